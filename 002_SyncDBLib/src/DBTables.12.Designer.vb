@@ -263,6 +263,382 @@ Partial Public Class DBTables
             xs.Add(dsSchema)
             Return type
         End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "RelationRules"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property RelationIdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRelationId
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property RuleNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRuleNumber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property SubDirColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSubDir
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MethodColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMethod
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property SaveHistoryColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSaveHistory
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DoSubsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDoSubs
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property FileMaskColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFileMask
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property IncludeAttrColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIncludeAttr
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ExcludeAttrColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExcludeAttr
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ForceAttrOnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnForceAttrOn
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ForceAttrOffColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnForceAttrOff
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DateLowColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDateLow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DateHighColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDateHigh
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DateRelativeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDateRelative
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property LastAlterDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLastAlterDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property LastAlterUserColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLastAlterUser
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property RetryBusyCountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRetryBusyCount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property RetryBusyWaitColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRetryBusyWait
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property FilterFileSizeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFilterFileSize
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DeleteFileSizeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDeleteFileSize
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ArchiveRuleIdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnArchiveRuleId
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property RestoreDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRestoreDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property FlagsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFlags
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Flags2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFlags2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MigratedUserPasswordColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMigratedUserPassword
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property NewUserNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNewUserName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property NewGroupNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNewGroupName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property NewShareNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNewShareName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As RelationRulesRow
+            Get
+                Return CType(Me.Rows(index),RelationRulesRow)
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Sub AddRelationRulesRow(ByVal row As RelationRulesRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Function AddRelationRulesRow( _
+                    ByVal parentRelationRootsRowByRelationRoots_RelationRules As RelationRootsRow,  _
+                    ByVal RuleNumber As Short,  _
+                    ByVal SubDir As String,  _
+                    ByVal Method As Short,  _
+                    ByVal SaveHistory As Boolean,  _
+                    ByVal DoSubs As Boolean,  _
+                    ByVal FileMask As String,  _
+                    ByVal IncludeAttr As Integer,  _
+                    ByVal ExcludeAttr As Integer,  _
+                    ByVal ForceAttrOn As Integer,  _
+                    ByVal ForceAttrOff As Integer,  _
+                    ByVal DateLow As Date,  _
+                    ByVal DateHigh As Date,  _
+                    ByVal DateRelative As Boolean,  _
+                    ByVal LastAlterDate As Date,  _
+                    ByVal LastAlterUser As String,  _
+                    ByVal RetryBusyCount As Short,  _
+                    ByVal RetryBusyWait As Double,  _
+                    ByVal FilterFileSize As Decimal,  _
+                    ByVal DeleteFileSize As Decimal,  _
+                    ByVal ArchiveRuleId As Integer,  _
+                    ByVal RestoreDate As Date,  _
+                    ByVal Flags As Integer,  _
+                    ByVal Flags2 As Integer,  _
+                    ByVal MigratedUserPassword As String,  _
+                    ByVal NewUserName As String,  _
+                    ByVal NewGroupName As String,  _
+                    ByVal NewShareName As String) As RelationRulesRow
+            Dim rowRelationRulesRow As RelationRulesRow = CType(Me.NewRow,RelationRulesRow)
+            Dim columnValuesArray() As Object = New Object() {Nothing, RuleNumber, SubDir, Method, SaveHistory, DoSubs, FileMask, IncludeAttr, ExcludeAttr, ForceAttrOn, ForceAttrOff, DateLow, DateHigh, DateRelative, LastAlterDate, LastAlterUser, RetryBusyCount, RetryBusyWait, FilterFileSize, DeleteFileSize, ArchiveRuleId, RestoreDate, Flags, Flags2, MigratedUserPassword, NewUserName, NewGroupName, NewShareName}
+            If (Not (parentRelationRootsRowByRelationRoots_RelationRules) Is Nothing) Then
+                columnValuesArray(0) = parentRelationRootsRowByRelationRoots_RelationRules(0)
+            End If
+            rowRelationRulesRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowRelationRulesRow)
+            Return rowRelationRulesRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function FindByRelationIdRuleNumber(ByVal RelationId As Integer, ByVal RuleNumber As Short) As RelationRulesRow
+            Return CType(Me.Rows.Find(New Object() {RelationId, RuleNumber}),RelationRulesRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As RelationRulesDataTable = CType(MyBase.Clone,RelationRulesDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New RelationRulesDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnRelationId = MyBase.Columns("RelationId")
+            Me.columnRuleNumber = MyBase.Columns("RuleNumber")
+            Me.columnSubDir = MyBase.Columns("SubDir")
+            Me.columnMethod = MyBase.Columns("Method")
+            Me.columnSaveHistory = MyBase.Columns("SaveHistory")
+            Me.columnDoSubs = MyBase.Columns("DoSubs")
+            Me.columnFileMask = MyBase.Columns("FileMask")
+            Me.columnIncludeAttr = MyBase.Columns("IncludeAttr")
+            Me.columnExcludeAttr = MyBase.Columns("ExcludeAttr")
+            Me.columnForceAttrOn = MyBase.Columns("ForceAttrOn")
+            Me.columnForceAttrOff = MyBase.Columns("ForceAttrOff")
+            Me.columnDateLow = MyBase.Columns("DateLow")
+            Me.columnDateHigh = MyBase.Columns("DateHigh")
+            Me.columnDateRelative = MyBase.Columns("DateRelative")
+            Me.columnLastAlterDate = MyBase.Columns("LastAlterDate")
+            Me.columnLastAlterUser = MyBase.Columns("LastAlterUser")
+            Me.columnRetryBusyCount = MyBase.Columns("RetryBusyCount")
+            Me.columnRetryBusyWait = MyBase.Columns("RetryBusyWait")
+            Me.columnFilterFileSize = MyBase.Columns("FilterFileSize")
+            Me.columnDeleteFileSize = MyBase.Columns("DeleteFileSize")
+            Me.columnArchiveRuleId = MyBase.Columns("ArchiveRuleId")
+            Me.columnRestoreDate = MyBase.Columns("RestoreDate")
+            Me.columnFlags = MyBase.Columns("Flags")
+            Me.columnFlags2 = MyBase.Columns("Flags2")
+            Me.columnMigratedUserPassword = MyBase.Columns("MigratedUserPassword")
+            Me.columnNewUserName = MyBase.Columns("NewUserName")
+            Me.columnNewGroupName = MyBase.Columns("NewGroupName")
+            Me.columnNewShareName = MyBase.Columns("NewShareName")
+        End Sub
     End Class
     
     '''<summary>

@@ -596,6 +596,35 @@ Partial Public Class DBTables
             End Set
         End Property
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property LastAlterDate() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableAlertData.LastAlterDateColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'LastAlterDate' in table 'AlertData' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAlertData.LastAlterDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property LastAlterUser() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAlertData.LastAlterUserColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'LastAlterUser' in table 'AlertData' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAlertData.LastAlterUserColumn) = value
+            End Set
+        End Property
     End Class
     
 End Class

@@ -161,6 +161,57 @@ Partial Public Class DBTables
                 Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FileActionsFileHistory")),FileHistoryRow())
             End If
         End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableFileActions = CType(Me.Table,FileActionsDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property RelationId() As Integer
+            Get
+                Return CType(Me(Me.tableFileActions.RelationIdColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableFileActions.RelationIdColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NodeId() As Integer
+            Get
+                Return CType(Me(Me.tableFileActions.NodeIdColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableFileActions.NodeIdColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property FileName() As String
+            Get
+                Return CType(Me(Me.tableFileActions.FileNameColumn),String)
+            End Get
+            Set
+                Me(Me.tableFileActions.FileNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property FileId() As Integer
+            Get
+                Return CType(Me(Me.tableFileActions.FileIdColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableFileActions.FileIdColumn) = value
+            End Set
+        End Property
     End Class
     
     '''<summary>

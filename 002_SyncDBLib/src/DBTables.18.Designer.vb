@@ -169,6 +169,13 @@ Partial Public Class DBTables
                 Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("Nodes_FileHistory")),FileHistoryRow())
             End If
         End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableNodes = CType(Me.Table,NodesDataTable)
+        End Sub
     End Class
     
     '''<summary>

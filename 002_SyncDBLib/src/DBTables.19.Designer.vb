@@ -578,6 +578,245 @@ Partial Public Class DBTables
             End Set
         End Property
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property RetryFileWait() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableRelationRoots.RetryFileWaitColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RetryFileWait' in table 'RelationRoots' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRelationRoots.RetryFileWaitColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property PriorityId() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableRelationRoots.PriorityIdColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PriorityId' in table 'RelationRoots' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRelationRoots.PriorityIdColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Compression() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableRelationRoots.CompressionColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Compression' in table 'RelationRoots' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRelationRoots.CompressionColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Encryption() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableRelationRoots.EncryptionColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Encryption' in table 'RelationRoots' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRelationRoots.EncryptionColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property MaxDeletesWarning() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableRelationRoots.MaxDeletesWarningColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MaxDeletesWarning' in table 'RelationRoots' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRelationRoots.MaxDeletesWarningColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property MaxDeletesCancel() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableRelationRoots.MaxDeletesCancelColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MaxDeletesCancel' in table 'RelationRoots' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRelationRoots.MaxDeletesCancelColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Flags() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableRelationRoots.FlagsColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Flags' in table 'RelationRoots' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRelationRoots.FlagsColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property BusyAgentId() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRelationRoots.BusyAgentIdColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BusyAgentId' in table 'RelationRoots' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRelationRoots.BusyAgentIdColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ScanSecurDate() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableRelationRoots.ScanSecurDateColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ScanSecurDate' in table 'RelationRoots' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRelationRoots.ScanSecurDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NextSecurityId() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableRelationRoots.NextSecurityIdColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NextSecurityId' in table 'RelationRoots' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRelationRoots.NextSecurityIdColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NextNodeId() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableRelationRoots.NextNodeIdColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NextNodeId' in table 'RelationRoots' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRelationRoots.NextNodeIdColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NextFileId() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableRelationRoots.NextFileIdColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NextFileId' in table 'RelationRoots' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRelationRoots.NextFileIdColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property LastCompleted() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableRelationRoots.LastCompletedColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'LastCompleted' in table 'RelationRoots' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRelationRoots.LastCompletedColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property LastFullScanDate() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableRelationRoots.LastFullScanDateColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'LastFullScanDate' in table 'RelationRoots' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRelationRoots.LastFullScanDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property LastFullScanFiles() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableRelationRoots.LastFullScanFilesColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'LastFullScanFiles' in table 'RelationRoots' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRelationRoots.LastFullScanFilesColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property LastFullScanDuration() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableRelationRoots.LastFullScanDurationColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'LastFullScanDuration' in table 'RelationRoots' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRelationRoots.LastFullScanDurationColumn) = value
+            End Set
+        End Property
     End Class
     
 End Class

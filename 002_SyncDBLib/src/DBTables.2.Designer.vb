@@ -25,10 +25,10 @@ Partial Public Class DBTables
                 Me.tableAgentLogons.InitVars
             End If
         End If
-        Me.tableMELRADEX_Control = CType(MyBase.Tables("MELRADEX_Control"),MELRADEX_ControlDataTable)
+        Me.tableSPI_Control = CType(MyBase.Tables("SPI_Control"),SPI_ControlDataTable)
         If (initTable = true) Then
-            If (Not (Me.tableMELRADEX_Control) Is Nothing) Then
-                Me.tableMELRADEX_Control.InitVars
+            If (Not (Me.tableSPI_Control) Is Nothing) Then
+                Me.tableSPI_Control.InitVars
             End If
         End If
         Me.tableAlertData = CType(MyBase.Tables("AlertData"),AlertDataDataTable)
@@ -202,8 +202,8 @@ Partial Public Class DBTables
         Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
         Me.tableAgentLogons = New AgentLogonsDataTable()
         MyBase.Tables.Add(Me.tableAgentLogons)
-        Me.tableMELRADEX_Control = New MELRADEX_ControlDataTable()
-        MyBase.Tables.Add(Me.tableMELRADEX_Control)
+        Me.tableSPI_Control = New SPI_ControlDataTable()
+        MyBase.Tables.Add(Me.tableSPI_Control)
         Me.tableAlertData = New AlertDataDataTable()
         MyBase.Tables.Add(Me.tableAlertData)
         Me.tableArchiveRules = New ArchiveRulesDataTable()
@@ -338,7 +338,7 @@ Partial Public Class DBTables
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Private Function ShouldSerializeMELRADEX_Control() As Boolean
+    Private Function ShouldSerializeSPI_Control() As Boolean
         Return false
     End Function
     

@@ -10,18 +10,6 @@ Partial Public Class DBTables
     Partial Public Class DesktopFoldersDataTable
         Inherits Data.TypedTableBase(Of DesktopFoldersRow)
         
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event DesktopFoldersRowChanging As DesktopFoldersRowChangeEventHandler
-        
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event DesktopFoldersRowChanged As DesktopFoldersRowChangeEventHandler
-        
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event DesktopFoldersRowDeleting As DesktopFoldersRowChangeEventHandler
-        
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event DesktopFoldersRowDeleted As DesktopFoldersRowChangeEventHandler
-        
         <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overloads Sub AddDesktopFoldersRow(ByVal row As DesktopFoldersRow)

@@ -376,6 +376,46 @@ Partial Public Class DBTables
         Public Sub SetFlagsNull()
             Me(Me.tableFileHistory.FlagsColumn) = Global.System.Convert.DBNull
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableFileHistory = CType(Me.Table,FileHistoryDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property RelationId() As Integer
+            Get
+                Return CType(Me(Me.tableFileHistory.RelationIdColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableFileHistory.RelationIdColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property FileId() As Integer
+            Get
+                Return CType(Me(Me.tableFileHistory.FileIdColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableFileHistory.FileIdColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property RootNumber() As Short
+            Get
+                Return CType(Me(Me.tableFileHistory.RootNumberColumn),Short)
+            End Get
+            Set
+                Me(Me.tableFileHistory.RootNumberColumn) = value
+            End Set
+        End Property
     End Class
     
     '''<summary>
@@ -595,6 +635,236 @@ Partial Public Class DBTables
             End Set
         End Property
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property LastAlterDate() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableRelationRules.LastAlterDateColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'LastAlterDate' in table 'RelationRules' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRelationRules.LastAlterDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property LastAlterUser() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRelationRules.LastAlterUserColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'LastAlterUser' in table 'RelationRules' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRelationRules.LastAlterUserColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property RetryBusyCount() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableRelationRules.RetryBusyCountColumn),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RetryBusyCount' in table 'RelationRules' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRelationRules.RetryBusyCountColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property RetryBusyWait() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableRelationRules.RetryBusyWaitColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RetryBusyWait' in table 'RelationRules' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRelationRules.RetryBusyWaitColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property FilterFileSize() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableRelationRules.FilterFileSizeColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FilterFileSize' in table 'RelationRules' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRelationRules.FilterFileSizeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property DeleteFileSize() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableRelationRules.DeleteFileSizeColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DeleteFileSize' in table 'RelationRules' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRelationRules.DeleteFileSizeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ArchiveRuleId() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableRelationRules.ArchiveRuleIdColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ArchiveRuleId' in table 'RelationRules' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRelationRules.ArchiveRuleIdColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property RestoreDate() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableRelationRules.RestoreDateColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RestoreDate' in table 'RelationRules' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRelationRules.RestoreDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Flags() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableRelationRules.FlagsColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Flags' in table 'RelationRules' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRelationRules.FlagsColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Flags2() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableRelationRules.Flags2Column),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Flags2' in table 'RelationRules' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRelationRules.Flags2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property MigratedUserPassword() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRelationRules.MigratedUserPasswordColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MigratedUserPassword' in table 'RelationRules' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRelationRules.MigratedUserPasswordColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NewUserName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRelationRules.NewUserNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NewUserName' in table 'RelationRules' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRelationRules.NewUserNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NewGroupName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRelationRules.NewGroupNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NewGroupName' in table 'RelationRules' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRelationRules.NewGroupNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NewShareName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRelationRules.NewShareNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NewShareName' in table 'RelationRules' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRelationRules.NewShareNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property RelationRootsRow() As RelationRootsRow
+            Get
+                Return CType(Me.GetParentRow(Me.Table.ParentRelations("RelationRoots_RelationRules")),RelationRootsRow)
+            End Get
+            Set
+                Me.SetParentRow(value, Me.Table.ParentRelations("RelationRoots_RelationRules"))
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function GetRelationRulePathsRows() As RelationRulePathsRow()
+            If (Me.Table.ChildRelations("FK_RelationRules_RelationRulePaths") Is Nothing) Then
+                Return New RelationRulePathsRow(-1) {}
+            Else
+                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_RelationRules_RelationRulePaths")),RelationRulePathsRow())
+            End If
+        End Function
     End Class
     
 End Class

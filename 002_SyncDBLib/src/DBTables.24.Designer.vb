@@ -154,6 +154,13 @@ Partial Public Class DBTables
         Public Sub SetContactPhoneNull()
             Me(Me.tableOEMInfo.ContactPhoneColumn) = Global.System.Convert.DBNull
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableOEMInfo = CType(Me.Table,OEMInfoDataTable)
+        End Sub
     End Class
     
     '''<summary>

@@ -14,6 +14,189 @@ Partial Public Class DBTables
         Public Sub SetOpenRetriesNull()
             Me(Me.tableQueue.OpenRetriesColumn) = Global.System.Convert.DBNull
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableQueue = CType(Me.Table,QueueDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property QRunTime() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableQueue.QRunTimeColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'QRunTime' in table 'Queue' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQueue.QRunTimeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property QID() As String
+            Get
+                Return CType(Me(Me.tableQueue.QIDColumn),String)
+            End Get
+            Set
+                Me(Me.tableQueue.QIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property RelationId() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableQueue.RelationIdColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RelationId' in table 'Queue' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQueue.RelationIdColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property RootIdx() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableQueue.RootIdxColumn),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RootIdx' in table 'Queue' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQueue.RootIdxColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property EventType() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableQueue.EventTypeColumn),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'EventType' in table 'Queue' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQueue.EventTypeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property QItemSubPath() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQueue.QItemSubPathColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'QItemSubPath' in table 'Queue' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQueue.QItemSubPathColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property QItemSubPath2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQueue.QItemSubPath2Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'QItemSubPath2' in table 'Queue' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQueue.QItemSubPath2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property QItemSubPath3() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQueue.QItemSubPath3Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'QItemSubPath3' in table 'Queue' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQueue.QItemSubPath3Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property QItemSubPath4() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQueue.QItemSubPath4Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'QItemSubPath4' in table 'Queue' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQueue.QItemSubPath4Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Flags() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableQueue.FlagsColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Flags' in table 'Queue' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQueue.FlagsColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property FileRetries() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableQueue.FileRetriesColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FileRetries' in table 'Queue' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQueue.FileRetriesColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OpenRetries() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableQueue.OpenRetriesColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OpenRetries' in table 'Queue' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQueue.OpenRetriesColumn) = value
+            End Set
+        End Property
     End Class
     
     '''<summary>

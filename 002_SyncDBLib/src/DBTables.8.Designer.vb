@@ -548,6 +548,29 @@ Partial Public Class DBTables
             End If
         End Sub
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.RootPathsRowDeletedEvent) Is Nothing) Then
+                RaiseEvent RootPathsRowDeleted(Me, New RootPathsRowChangeEvent(CType(e.Row,RootPathsRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.RootPathsRowDeletingEvent) Is Nothing) Then
+                RaiseEvent RootPathsRowDeleting(Me, New RootPathsRowChangeEvent(CType(e.Row,RootPathsRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub RemoveRootPathsRow(ByVal row As RootPathsRow)
+            Me.Rows.Remove(row)
+        End Sub
     End Class
     
 End Class

@@ -15,7 +15,7 @@ Partial Public Class DBTables
     
     Private tableAgentLogons As AgentLogonsDataTable
     
-    Private tableMELRADEX_Control As MELRADEX_ControlDataTable
+    Private tableSPI_Control As SPI_ControlDataTable
     
     Private tableAlertData As AlertDataDataTable
     
@@ -127,8 +127,8 @@ Partial Public Class DBTables
             If (Not (ds.Tables("AgentLogons")) Is Nothing) Then
                 MyBase.Tables.Add(New AgentLogonsDataTable(ds.Tables("AgentLogons")))
             End If
-            If (Not (ds.Tables("MELRADEX_Control")) Is Nothing) Then
-                MyBase.Tables.Add(New MELRADEX_ControlDataTable(ds.Tables("MELRADEX_Control")))
+            If (Not (ds.Tables("SPI_Control")) Is Nothing) Then
+                MyBase.Tables.Add(New SPI_ControlDataTable(ds.Tables("SPI_Control")))
             End If
             If (Not (ds.Tables("AlertData")) Is Nothing) Then
                 MyBase.Tables.Add(New AlertDataDataTable(ds.Tables("AlertData")))
@@ -233,9 +233,9 @@ Partial Public Class DBTables
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
      Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property MELRADEX_Control() As MELRADEX_ControlDataTable
+    Public ReadOnly Property SPI_Control() As SPI_ControlDataTable
         Get
-            Return Me.tableMELRADEX_Control
+            Return Me.tableSPI_Control
         End Get
     End Property
     
@@ -549,8 +549,8 @@ Partial Public Class DBTables
             If (Not (ds.Tables("AgentLogons")) Is Nothing) Then
                 MyBase.Tables.Add(New AgentLogonsDataTable(ds.Tables("AgentLogons")))
             End If
-            If (Not (ds.Tables("MELRADEX_Control")) Is Nothing) Then
-                MyBase.Tables.Add(New MELRADEX_ControlDataTable(ds.Tables("MELRADEX_Control")))
+            If (Not (ds.Tables("SPI_Control")) Is Nothing) Then
+                MyBase.Tables.Add(New SPI_ControlDataTable(ds.Tables("SPI_Control")))
             End If
             If (Not (ds.Tables("AlertData")) Is Nothing) Then
                 MyBase.Tables.Add(New AlertDataDataTable(ds.Tables("AlertData")))
