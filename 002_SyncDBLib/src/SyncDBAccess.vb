@@ -81,7 +81,7 @@ Public Class SyncDBAccess : Implements IDisposable
          DataAdapterFree(Tables.Nodes)
          DataAdapterFree(Tables.FileActions)
          DataAdapterFree(Tables.FileHistory)
-         DataAdapterFree(Tables.MELRADEX_Control)
+         DataAdapterFree(Tables.SPI_Control)
          ' Once Tables is Nothing, later calls return early above. ReadOEMxml creates a fresh
          ' DBTables when it finds Nothing.
          Tables.Dispose() : Tables = Nothing
@@ -129,7 +129,7 @@ Public Class SyncDBAccess : Implements IDisposable
          Case "Schedules" : daSQL = daSQLSchedules : daOle = daOleSchedules
          Case "Security" : daSQL = daSQLSecurity : daOle = daOleSecurity
          Case "SmtpProfiles" : daSQL = daSQLSmtpProfiles : daOle = daOleSmtpProfiles
-         Case "MELRADEX_Control" : daSQL = daSQLSPI_Control : daOle = daOleMELRADEX_Control
+         Case "SPI_Control" : daSQL = daSQLSPI_Control : daOle = daOleMELRADEX_Control
          ' Any name without a Case here throws. A new table needs a field pair, a Case here and
          ' a matching Case in DataAdapterSet.
          Case Else : Throw (New ApplicationException(MELRADEX_Msg(2843) & TableName))
@@ -167,7 +167,7 @@ Public Class SyncDBAccess : Implements IDisposable
          Case "Schedules" : daSQLSchedules = daSQL : daOleSchedules = daOle
          Case "Security" : daSQLSecurity = daSQL : daOleSecurity = daOle
          Case "SmtpProfiles" : daSQLSmtpProfiles = daSQL : daOleSmtpProfiles = daOle
-         Case "MELRADEX_Control" : daSQLSPI_Control = daSQL : daOleMELRADEX_Control = daOle
+         Case "SPI_Control" : daSQLSPI_Control = daSQL : daOleMELRADEX_Control = daOle
          Case Else : Throw (New ApplicationException(MELRADEX_Msg(2844) & TableName))
       End Select
    End Sub
@@ -185,7 +185,7 @@ Public Class SyncDBAccess : Implements IDisposable
    '=                                 builder's default select statement.  
    '=                                 Default (SelectStmt) is Null.
    '- -------------------------------------------------------------------------------------------------------===
-   Public Sub DataAdapterInit(ByVal Tbl As DataTable, ByVal BuildCmds As Boolean, Optional ByVal LoadSchema As Boolean = False, _
+   Public Sub DataAdapterInit(ByVal Tbl As DataTable, Optional ByVal BuildCmds As Boolean = False, Optional ByVal LoadSchema As Boolean = False, _
    Optional ByVal SelectStmt As String = "")
       Dim daSQL As SqlDataAdapter = Nothing, daOle As OleDbDataAdapter = Nothing
       Dim iStackX As Integer
@@ -474,15 +474,15 @@ Public Class SyncDBAccess : Implements IDisposable
             '= Use Cursor paging, it tends to run faster for large tables, but must be indexed by Index key, in our 
             '= case FileId.  Delete the FileHistory list first, then the Nodes table:
             If RootNumber >= 0 Then
-               ' Each pass reads the 5000 lowest FileIds and deletes every row of the relation
-               ' up to the last one read. For example, if a batch ends at FileId 9120, all rows
-               ' with FileId <= 9120 go. The loop stops when the select returns no rows.
+               ' Each pass reads the root's 5000 lowest FileIds and deletes the root's rows up to
+               ' the last one read. For example, if a batch ends at FileId 9120, all the root's
+               ' rows with FileId <= 9120 go. The loop stops when the select returns no rows.
                Do While True
                   cADONet.FillDataTable("Select top 5000 * from FileHistory WHERE RelationId=" & RelationId.ToString & " and RootNumber=" & RootNumber & " Order by FileId ", Nothing, CommandType.Text, 600, Nothing, Nothing, False, FileHistory, 0, Nothing, Nothing)
                   If FileHistory.Rows.Count = 0 Then Exit Do
                   ' The last row is the highest FileId of the batch only because of the ORDER
                   ' BY FileId above. Changing the sort breaks the cut-off.
-                  i += cADONet.ExecuteCmd(cADONet.FormatSQLCommands("<DELETE *> FROM FileHistory WHERE RelationId=" & RelationId.ToString & " and FileId <= " & FileHistory(FileHistory.Rows.Count - 1).FileId), CommandType.Text, 1800, Nothing, Nothing, Nothing)
+                  i += cADONet.ExecuteCmd(cADONet.FormatSQLCommands("<DELETE *> FROM FileHistory WHERE RelationId=" & RelationId.ToString & " and RootNumber=" & RootNumber & " and FileId <= " & FileHistory(FileHistory.Rows.Count - 1).FileId), CommandType.Text, 1800, Nothing, Nothing, Nothing)
                Loop
             Else
                Do While True
