@@ -43,10 +43,14 @@ Friend Module TestDatabase
         End Using
     End Function
 
-    Public Function Count(ByVal Sql As String) As Integer
+    Public Function Scalar(ByVal Sql As String) As Object
         Using Connection As New SqlConnection(ConnectionString)
             Connection.Open()
-            Return CInt(New SqlCommand(Sql, Connection).ExecuteScalar())
+            Return New SqlCommand(Sql, Connection).ExecuteScalar()
         End Using
+    End Function
+
+    Public Function Count(ByVal Sql As String) As Integer
+        Return CInt(Scalar(Sql))
     End Function
 End Module

@@ -1,4 +1,4 @@
-Imports SPI = SPICommonLib.SPICommon
+Imports SPI = MELRADEXCommonLib.MELRADEXCommon
 Imports SPIDB = SPIDBLib.SPIDB
 Imports SPIDBAccess = SPIDBLib.SPIDBAccess
 Imports DBTables = SyncDBLib.DBTables
@@ -32,7 +32,7 @@ Public Class SPISyncBusy
     Try
       Dim LockPath As String
       Dim RelationId As Integer
-      ThisRoutineInstance = cSPI.SPI_RoutinePush(ThisRoutineName, -2)
+      ThisRoutineInstance = cMELRADEX.MELRADEX_RoutinePush(ThisRoutineName, -2)
       RelationId = RelationRootsRow.RelationId
       ' The lock file name is built from the relation id, e.g. RelationId 42 gives the base path &
       ' "_R42.tmp". The "_R" prefix keeps it apart from the schedule file for the same number
@@ -40,7 +40,7 @@ Public Class SPISyncBusy
       LockPath = cSyncCommon.LockPathBasePath(False) & "_R" & RelationId.ToString & ".tmp"
       ' The file lock is taken before any DB change, so a run that fails here never overwrites the
       ' busy fields of the run that holds it.
-      FileStream = cSPI.SPI_FileLockSet(LockPath)
+      FileStream = cMELRADEX.MELRADEX_FileLockSet(LockPath)
       If FileStream Is Nothing Then
         Return False
       End If
@@ -59,7 +59,7 @@ Public Class SPISyncBusy
             .BusyExecId = ExecId
             .BusyMachine = System.Environment.MachineName
             .BusyProcessId = Process.GetCurrentProcess.Id
-            .UserId = cSPI.SPI_GetLogonId
+            .UserId = cMELRADEX.MELRADEX_GetLogonId
             .LastExecuted = System.DateTime.UtcNow
             .SchedulerUsed = System.Environment.MachineName
           End With
@@ -91,10 +91,10 @@ Public Class SPISyncBusy
       Return True
 
     Catch ex As Exception
-      SPI_AssertErrAttach(ex, "", "")
+      MELRADEX_AssertErrAttach(ex, "", "")
       Throw
     Finally
-      cSPI.SPI_RoutinePop(ThisRoutineInstance)
+      cMELRADEX.MELRADEX_RoutinePop(ThisRoutineInstance)
     End Try
   End Function
 
@@ -112,7 +112,7 @@ Public Class SPISyncBusy
     Dim LockPath As String = ""
     Try
       Dim RelationId As Integer
-      ThisRoutineInstance = cSPI.SPI_RoutinePush(ThisRoutineName, -2)
+      ThisRoutineInstance = cMELRADEX.MELRADEX_RoutinePush(ThisRoutineName, -2)
       RelationId = RelationRootsRow.RelationId
       LockPath = cSyncCommon.LockPathBasePath(False) & "_R" & RelationId.ToString & ".tmp"
       Dim DBUpdated As Boolean
@@ -145,7 +145,7 @@ Public Class SPISyncBusy
       End While
 
     Catch ex As Exception
-      SPI_AssertErrAttach(ex, "", "")
+      MELRADEX_AssertErrAttach(ex, "", "")
       Throw
     Finally
       ' The lock is released in Finally, so it is let go even when the update throws. On success
@@ -161,7 +161,7 @@ Public Class SPISyncBusy
         End Try
         RelationMakeAvailable = True
       End If
-      cSPI.SPI_RoutinePop(ThisRoutineInstance)
+      cMELRADEX.MELRADEX_RoutinePop(ThisRoutineInstance)
     End Try
   End Function
   ''' <summary>
@@ -184,7 +184,7 @@ Public Class SPISyncBusy
     Dim FileDeleted As Boolean = False
     Try
       Dim RelationId As Integer
-      ThisRoutineInstance = cSPI.SPI_RoutinePush(ThisRoutineName, -2)
+      ThisRoutineInstance = cMELRADEX.MELRADEX_RoutinePush(ThisRoutineName, -2)
       RelationId = RelationRootsRow.RelationId
       LockPath = cSyncCommon.LockPathBasePath(False) & "_R" & RelationId.ToString & ".tmp"
       Try
@@ -234,10 +234,10 @@ Public Class SPISyncBusy
             End If
             If System.DateTime.UtcNow < ExpireDateTime Then
               'wait and try again.
-              cSPI.SPI_Sleep(500, False)
+              cMELRADEX.MELRADEX_Sleep(500, False)
             Else
               'wait too long, abort
-              cSPI.cSPILog.InsertMsg("Aborting reset because it took too long. ", True, True)
+              cMELRADEX.cMELRADEXLog.InsertMsg("Aborting reset because it took too long. ", True, True)
               ' After giving up the method still returns True, because the file was deleted,
               ' although BusyProcessId may still be non-zero in the DB.
               DBUpdated = True
@@ -251,10 +251,10 @@ Public Class SPISyncBusy
       End If
       Return FileDeleted
     Catch ex As Exception
-      SPI_AssertErrAttach(ex, "", "")
+      MELRADEX_AssertErrAttach(ex, "", "")
       Throw
     Finally
-      cSPI.SPI_RoutinePop(ThisRoutineInstance)
+      cMELRADEX.MELRADEX_RoutinePop(ThisRoutineInstance)
     End Try
   End Function
   ''' <summary>
@@ -273,12 +273,12 @@ Public Class SPISyncBusy
     Try
       Dim LockPath As String
       Dim ScheduleId As Integer
-      ThisRoutineInstance = cSPI.SPI_RoutinePush(ThisRoutineName, -2)
+      ThisRoutineInstance = cMELRADEX.MELRADEX_RoutinePush(ThisRoutineName, -2)
       ScheduleId = SchedulesRow.ScheduleId
       ' Same naming as the relation lock but with an "_S" prefix, e.g. ScheduleId 7 gives the base
       ' path & "_S7.tmp".
       LockPath = cSyncCommon.LockPathBasePath(False) & "_S" & ScheduleId.ToString & ".tmp"
-      FileStream = cSPI.SPI_FileLockSet(LockPath)
+      FileStream = cMELRADEX.MELRADEX_FileLockSet(LockPath)
       If FileStream Is Nothing Then
         AlreadyBusy = True
         Return False
@@ -313,7 +313,7 @@ Public Class SPISyncBusy
             .ExecId = ExecId
             .BusyMachine = System.Environment.MachineName
             .BusyProcessId = Process.GetCurrentProcess.Id
-            .UserId = cSPI.SPI_GetLogonId
+            .UserId = cMELRADEX.MELRADEX_GetLogonId
           End With
           cSyncDBAccess.DataAdapterUpdate(cSyncDBAccess.Tables.Schedules)
           DBUpdated = True
@@ -339,10 +339,10 @@ Public Class SPISyncBusy
       Return True
 
     Catch ex As Exception
-      SPI_AssertErrAttach(ex, "", "")
+      MELRADEX_AssertErrAttach(ex, "", "")
       Throw
     Finally
-      cSPI.SPI_RoutinePop(ThisRoutineInstance)
+      cMELRADEX.MELRADEX_RoutinePop(ThisRoutineInstance)
     End Try
   End Function
   ''' <summary>
@@ -362,7 +362,7 @@ Public Class SPISyncBusy
     Dim StatusMsg As String = ""
     Try
       Dim ScheduleId As Integer
-      ThisRoutineInstance = cSPI.SPI_RoutinePush(ThisRoutineName, -2)
+      ThisRoutineInstance = cMELRADEX.MELRADEX_RoutinePush(ThisRoutineName, -2)
       ScheduleId = SchedulesRow.ScheduleId
       LockPath = cSyncCommon.LockPathBasePath(False) & "_S" & ScheduleId.ToString & ".tmp"
 
@@ -408,7 +408,7 @@ Public Class SPISyncBusy
       'Do the error handling here.
       If StatusMsgSeverity Then
         ' Logging runs only when Reschedule left a non-zero severity.
-        cSPI.SPI_ErrClear()
+        cMELRADEX.MELRADEX_ErrClear()
         cSyncCommon.LogEvent(StatusMsgSeverity, StatusMsgCategory, StatusMsg, "", False, "", False, 0L, 0.0, -1, False, True)
       End If
       Try
@@ -424,10 +424,10 @@ Public Class SPISyncBusy
       Return True
 
     Catch ex As Exception
-      SPI_AssertErrAttach(ex, "", "")
+      MELRADEX_AssertErrAttach(ex, "", "")
       Throw
     Finally
-      cSPI.SPI_RoutinePop(ThisRoutineInstance)
+      cMELRADEX.MELRADEX_RoutinePop(ThisRoutineInstance)
     End Try
   End Function
   ''' <summary>
@@ -450,7 +450,7 @@ Public Class SPISyncBusy
     Try
       Dim ScheduleId As Integer
 
-      ThisRoutineInstance = cSPI.SPI_RoutinePush(ThisRoutineName, -2)
+      ThisRoutineInstance = cMELRADEX.MELRADEX_RoutinePush(ThisRoutineName, -2)
       If SchedulesRow.Status <> "B" AndAlso SchedulesRow.Status <> "M" Then
         'it is not stuck busy. Exit quietly
         ScheduleResetBusy = False
@@ -471,7 +471,7 @@ Public Class SPISyncBusy
 
         'Reset the DB
         If FileDeleted = False Then
-          cSPI.cSPILog.InsertMsg("The file wasn't locked. Path=" & LockPath, True, True)
+          cMELRADEX.cMELRADEXLog.InsertMsg("The file wasn't locked. Path=" & LockPath, True, True)
         End If
         DBUpdated = False
         While Not DBUpdated
@@ -519,10 +519,10 @@ Public Class SPISyncBusy
             End If
             If System.DateTime.UtcNow < ExpireDateTime Then
               'Wait and try again.
-              cSPI.SPI_Sleep(500, False)
+              cMELRADEX.MELRADEX_Sleep(500, False)
             Else
               'Wait too long, abort.
-              cSPI.cSPILog.InsertMsg("Aborting reset because it took too long. ", True, True)
+              cMELRADEX.cMELRADEXLog.InsertMsg("Aborting reset because it took too long. ", True, True)
               DBUpdated = True
             End If
 
@@ -535,11 +535,11 @@ Public Class SPISyncBusy
       Return FileDeleted
 
     Catch ex As Exception
-      SPI_AssertErrAttach(ex, "", "")
+      MELRADEX_AssertErrAttach(ex, "", "")
       Throw
 
     Finally
-      cSPI.SPI_RoutinePop(ThisRoutineInstance)
+      cMELRADEX.MELRADEX_RoutinePop(ThisRoutineInstance)
     End Try
   End Function
   ''' <summary>
@@ -551,15 +551,15 @@ Public Class SPISyncBusy
 
     'The object is disposed of in the caller after this is used.
     Try
-      ThisRoutineInstance = cSPI.SPI_RoutinePush(ThisRoutineName, -2)
+      ThisRoutineInstance = cMELRADEX.MELRADEX_RoutinePush(ThisRoutineName, -2)
       cSyncCommon = clsSyncCommon
       cSyncDBAccess = cSyncCommon.cSyncDBAccess
 
     Catch ex As Exception
-      SPI_AssertErrAttach(ex, "", "")
+      MELRADEX_AssertErrAttach(ex, "", "")
       Throw
     Finally
-      cSPI.SPI_RoutinePop(ThisRoutineInstance)
+      cMELRADEX.MELRADEX_RoutinePop(ThisRoutineInstance)
     End Try
   End Sub
 
