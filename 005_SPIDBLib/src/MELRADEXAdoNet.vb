@@ -59,7 +59,7 @@ Public Class MELRADEXAdoNet
     ''' Makes the table's adapter for the current provider. Its SELECT lists the table's columns,
     ''' or is SelectStmt when one is given; with LoadSchema, SelectStmt is added to the listed
     ''' SELECT and the table takes the database's schema (field sizes, keys). BuildCmds builds the
-    ''' INSERT, UPDATE and DELETE commands from the SELECT.
+    ''' INSERT, UPDATE and DELETE commands from the SELECT. The adapter it replaces is disposed.
     ''' </summary>
     Public Sub DataAdapterInit(ByVal Tbl As DataTable, ByVal BuildCmds As Boolean, ByRef daSQL As SqlDataAdapter, ByRef daOle As OleDbDataAdapter,
                                ByVal LoadSchema As Boolean, ByVal SelectStmt As String)
@@ -80,6 +80,7 @@ Public Class MELRADEXAdoNet
                 Adapter.DeleteCommand = Builder.GetDeleteCommand(True)
             End If
             If LoadSchema Then Adapter.FillSchema(Tbl, SchemaType.Mapped)
+            If CurrentAdapter(daSQL, daOle) IsNot Nothing Then CurrentAdapter(daSQL, daOle).Dispose()
             If m_IsSqlServer Then daSQL = CType(Adapter, SqlDataAdapter) Else daOle = CType(Adapter, OleDbDataAdapter)
         Catch ex As Exception
             MELRADEX_AssertErrAttach(ex)
