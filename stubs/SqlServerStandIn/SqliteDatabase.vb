@@ -97,7 +97,7 @@ Friend Class SqliteDatabase
     ''' Where SQLite's SQL differs from T-SQL: "SELECT TOP n ..." becomes "SELECT ... LIMIT n",
     ''' and nvarchar(max) gets a size that SQLite takes.
     ''' </summary>
-    Friend Shared Function Translate(ByVal Statement As String) As String
+    Private Shared Function Translate(ByVal Statement As String) As String
         Statement = Regex.Replace(Statement, "\(\s*max\s*\)", "(1073741823)", RegexOptions.IgnoreCase)
         Dim Top As Match = Regex.Match(Statement, "^(\s*SELECT\s+)TOP\s*\(?\s*(\d+)\s*\)?\s+", RegexOptions.IgnoreCase)
         If Top.Success Then
@@ -150,7 +150,6 @@ Friend Class SqliteDatabase
         If TypeOf Value Is Date Then Return CDate(Value).ToString("yyyy-MM-dd HH:mm:ss.fff", CultureInfo.InvariantCulture)
         If TypeOf Value Is Decimal Then Return CDec(Value).ToString(CultureInfo.InvariantCulture)
         If TypeOf Value Is Boolean Then Return If(CBool(Value), 1L, 0L)
-        If TypeOf Value Is Guid Then Return Value.ToString
         Return Value
     End Function
 

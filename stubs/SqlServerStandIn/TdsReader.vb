@@ -61,11 +61,12 @@ Friend Class TdsReader
 
     ''' <summary>
     ''' Reads a TYPE_INFO and the value after it, as the .NET value it stands for (DBNull for NULL).
+    ''' SqlClient sends parameters in the nullable types: those of the schema's columns are read.
     ''' </summary>
     Public Function TypedValue() As Object
         Dim TdsType As Byte = [Byte]()
         Select Case TdsType
-            Case &H26, &H68, &H6D, &H6E, &H6F, &H24 ' INTN, BITN, FLTN, MONEYN, DATETIMN, GUID
+            Case &H26, &H68, &H6D, &H6E, &H6F ' INTN, BITN, FLTN, MONEYN, DATETIMN
                 [Byte]()
                 Dim Length As Integer = [Byte]()
                 If Length = 0 Then Return DBNull.Value
@@ -80,25 +81,18 @@ Friend Class TdsReader
                 Dim Magnitude(15) As Byte
                 Array.Copy(Bytes(Length - 1), Magnitude, Length - 1)
                 Return New Decimal(BitConverter.ToInt32(Magnitude, 0), BitConverter.ToInt32(Magnitude, 4), BitConverter.ToInt32(Magnitude, 8), Not Positive, Scale)
-            Case &HE7, &HEF, &HA7, &HAF ' NVARCHAR, NCHAR, BIGVARCHAR, BIGCHAR
+            Case &HE7, &HEF ' NVARCHAR, NCHAR
                 Dim MaxLength As Integer = [UShort]()
                 Bytes(5)
                 Dim Data() As Byte = If(MaxLength = &HFFFF, PlpBytes(), ShortLengthBytes())
                 If Data Is Nothing Then Return DBNull.Value
-                Return If(TdsType = &HE7 OrElse TdsType = &HEF, Encoding.Unicode.GetString(Data), Encoding.GetEncoding(1252).GetString(Data))
-            Case &HA5, &HAD ' BIGVARBINARY, BIGBINARY
-                Dim MaxLength As Integer = [UShort]()
-                Dim Data() As Byte = If(MaxLength = &HFFFF, PlpBytes(), ShortLengthBytes())
-                If Data Is Nothing Then Return DBNull.Value
-                Return Data
-            Case &H63 ' NTEXT
+                Return Encoding.Unicode.GetString(Data)
+            Case &H63 ' NTEXT, which SqlClient uses for a long sp_executesql statement
                 Int()
                 Bytes(5)
                 Dim Length As Integer = Int()
                 If Length = -1 Then Return DBNull.Value
                 Return Encoding.Unicode.GetString(Bytes(Length))
-            Case &H30, &H32, &H34, &H38, &H7F, &H3E, &H3C, &H3D ' INT1, BIT, INT2, INT4, INT8, FLT8, MONEY, DATETIME
-                Return FixedValue(TdsType, If(TdsType = &H30 OrElse TdsType = &H32, 1, If(TdsType = &H34, 2, If(TdsType = &H38, 4, 8))))
             Case Else
                 Throw New NotSupportedException("The SQL Server stand-in does not take parameters of TDS type " & TdsType)
         End Select
@@ -106,23 +100,21 @@ Friend Class TdsReader
 
     Private Function FixedValue(ByVal TdsType As Byte, ByVal Length As Integer) As Object
         Select Case TdsType
-            Case &H68, &H32
+            Case &H68
                 Return [Byte]() <> 0
-            Case &H6D, &H3E
+            Case &H6D
                 If Length = 4 Then Return CDbl(BitConverter.ToSingle(Bytes(4), 0))
                 Return BitConverter.ToDouble(Bytes(8), 0)
-            Case &H6E, &H3C
+            Case &H6E
                 If Length = 4 Then Return Int() / 10000D
                 Dim High As Long = Int()
                 Dim Low As Long = BitConverter.ToUInt32(Bytes(4), 0)
                 Return ((High << 32) Or Low) / 10000D
-            Case &H6F, &H3D
+            Case &H6F
                 If Length = 4 Then Return BaseDate.AddDays([UShort]()).AddMinutes([UShort]())
                 Dim Days As Integer = Int()
                 Dim Ticks As Long = BitConverter.ToUInt32(Bytes(4), 0)
                 Return BaseDate.AddDays(Days).AddTicks(CLng(Math.Round(Ticks * TimeSpan.TicksPerSecond / 300.0)))
-            Case &H24
-                Return New Guid(Bytes(16))
             Case Else
                 Select Case Length
                     Case 1 : Return [Byte]()

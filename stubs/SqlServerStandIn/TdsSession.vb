@@ -31,16 +31,21 @@ Friend Class TdsSession
             Dim Payload() As Byte = Nothing
             Do While ReadMessage(MessageType, Payload)
                 Dim Reply As New TdsWriter
-                Select Case MessageType
-                    Case TypePreLogin : WritePreLogin(Reply)
-                    Case TypeLogin : WriteLogin(Reply)
-                    Case TypeBatch : RunBatch(New TdsReader(Payload), Reply)
-                    Case TypeRpc : RunRpc(New TdsReader(Payload), Reply)
-                    Case TypeAttention : Reply.Done(TokenDone, DoneAttention, 0, 0)
-                    Case Else
-                        Reply.ErrorToken("The SQL Server stand-in does not take TDS message type " & MessageType)
-                        Reply.Done(TokenDone, DoneError, 0, 0)
-                End Select
+                Try
+                    Select Case MessageType
+                        Case TypePreLogin : WritePreLogin(Reply)
+                        Case TypeLogin : WriteLogin(Reply)
+                        Case TypeBatch : RunBatch(New TdsReader(Payload), Reply)
+                        Case TypeRpc : RunRpc(New TdsReader(Payload), Reply)
+                        Case TypeAttention : Reply.Done(TokenDone, DoneAttention, 0, 0)
+                        Case Else : Throw New NotSupportedException("The SQL Server stand-in does not take TDS message type " & MessageType)
+                    End Select
+                Catch ex As Exception When TypeOf ex Is NotSupportedException OrElse TypeOf ex Is ArgumentException
+                    ' A request it cannot read is answered with an error, which SqlClient raises.
+                    Reply = New TdsWriter
+                    Reply.ErrorToken(ex.Message)
+                    Reply.Done(TokenDone, DoneError, 0, 0)
+                End Try
                 SendMessage(Reply.ToArray)
             Loop
         Catch ex As IOException

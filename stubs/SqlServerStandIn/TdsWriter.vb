@@ -146,18 +146,18 @@ Friend Class TdsWriter
     ''' </summary>
     Private Shared Function FixedType(ByVal Column As ResultColumn, ByRef Length As Integer) As Byte
         Select Case Column.TypeName
-            Case "int", "integer", "smallint", "tinyint", "bigint"
+            Case "int", "smallint", "tinyint", "bigint"
                 Length = IntSize(Column.TypeName)
                 Return CByte(If(Column.Nullable, &H26, If(Length = 1, &H30, If(Length = 2, &H34, If(Length = 4, &H38, &H7F)))))
-            Case "bit", "boolean"
+            Case "bit"
                 Length = 1 : Return CByte(If(Column.Nullable, &H68, &H32))
-            Case "float", "double"
+            Case "float"
                 Length = 8 : Return CByte(If(Column.Nullable, &H6D, &H3E))
-            Case "real", "single"
+            Case "real"
                 Length = 4 : Return CByte(If(Column.Nullable, &H6D, &H3B))
-            Case "money", "smallmoney"
+            Case "money"
                 Length = 8 : Return CByte(If(Column.Nullable, &H6E, &H3C))
-            Case "datetime", "smalldatetime", "date", "datetime2"
+            Case "datetime"
                 Length = 8 : Return CByte(If(Column.Nullable, &H6F, &H3D))
             Case Else
                 Return 0
@@ -170,7 +170,7 @@ Friend Class TdsWriter
         If TdsType <> 0 Then
             [Byte](TdsType)
             If Column.Nullable Then [Byte](CByte(Length))
-        ElseIf Column.TypeName = "decimal" OrElse Column.TypeName = "numeric" Then
+        ElseIf Column.TypeName = "decimal" Then
             [Byte](&H6A) : [Byte](CByte(DecimalSize(Column.Precision))) : [Byte](Column.Precision) : [Byte](Column.Scale)
         Else
             [Byte](&HE7)
@@ -190,24 +190,24 @@ Friend Class TdsWriter
             If Column.Nullable Then [Byte](CByte(Length))
         End If
         Select Case Column.TypeName
-            Case "int", "integer", "smallint", "tinyint", "bigint"
+            Case "int", "smallint", "tinyint", "bigint"
                 Bytes(BitConverter.GetBytes(Convert.ToInt64(Data)), 0, Length)
-            Case "bit", "boolean"
+            Case "bit"
                 [Byte](CByte(If(Convert.ToBoolean(Data), 1, 0)))
-            Case "float", "double"
+            Case "float"
                 Bytes(BitConverter.GetBytes(Convert.ToDouble(Data)), 0, 8)
-            Case "real", "single"
+            Case "real"
                 Bytes(BitConverter.GetBytes(Convert.ToSingle(Data)), 0, 4)
-            Case "money", "smallmoney"
+            Case "money"
                 Dim Units As Long = CLng(Math.Round(Convert.ToDecimal(Data) * 10000D))
                 Int(CInt(Units >> 32)) : Bytes(BitConverter.GetBytes(CUInt(Units And &HFFFFFFFFL)), 0, 4)
-            Case "datetime", "smalldatetime", "date", "datetime2"
+            Case "datetime"
                 Dim Moment As Date = If(TypeOf Data Is Date, CDate(Data), Date.Parse(CStr(Data), Globalization.CultureInfo.InvariantCulture))
                 Dim Days As Integer = CInt((Moment.Date - BaseDate).TotalDays)
                 Dim Ticks As Long = CLng(Math.Round(Moment.TimeOfDay.Ticks * 300.0 / TimeSpan.TicksPerSecond))
                 If Ticks >= 300L * 86400 Then Days += 1 : Ticks = 0
                 Int(Days) : Int(CInt(Ticks))
-            Case "decimal", "numeric"
+            Case "decimal"
                 If IsNull Then [Byte](0) : Return
                 Dim Scaled As Decimal = Decimal.Round(Convert.ToDecimal(Data), Column.Scale) * CDec(Math.Pow(10, Column.Scale))
                 Dim Parts() As Integer = Decimal.GetBits(Decimal.Truncate(Scaled))
