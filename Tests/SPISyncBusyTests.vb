@@ -30,10 +30,7 @@ Public Class SPISyncBusyTests
         Common = New SyncCommon(MELRADEX)
         Busy = New SPISyncBusy(Common)
         Tables = Common.cSyncDBAccess.Tables
-        For Each Table As DataTable In {Tables.DesktopFolders, Tables.RelationRoots, Tables.Schedules}
-            Common.cSyncDBAccess.DataAdapterInit(Table, True)
-            Common.cSyncDBAccess.DataAdapterFill(Table)
-        Next
+        TestDatabase.Load(Common.cSyncDBAccess, Tables.DesktopFolders, Tables.RelationRoots, Tables.Schedules)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -17,11 +17,6 @@ Public Class SyncDBAccessTests
         If Not Disposed Then Access.Dispose()
     End Sub
 
-    Private Sub LoadFolders(ByVal Access As SyncDBAccess)
-        Access.DataAdapterInit(Access.Tables.DesktopFolders, True)
-        Access.DataAdapterFill(Access.Tables.DesktopFolders)
-    End Sub
-
     <Fact>
     Public Sub LoadsATableAndANarrowedSelect()
         TestDatabase.Execute("INSERT INTO DesktopFolders (DesktopFolderId, FolderName) VALUES (1, 'one'), (2, 'two')")
@@ -39,7 +34,7 @@ Public Class SyncDBAccessTests
     <Fact>
     Public Sub SavesInsertsUpdatesAndDeletes()
         TestDatabase.Execute("INSERT INTO DesktopFolders (DesktopFolderId, FolderName, LastAlterDate) VALUES (1, 'one', '2026-01-02 03:04:05.123'), (2, 'two', NULL)")
-        LoadFolders(Access)
+        TestDatabase.Load(Access, Access.Tables.DesktopFolders)
         Dim Folders As DBTables.DesktopFoldersDataTable = Access.Tables.DesktopFolders
         Dim Added As DBTables.DesktopFoldersRow = Folders.NewDesktopFoldersRow
         Added.DesktopFolderId = 3
@@ -53,7 +48,7 @@ Public Class SyncDBAccessTests
         Added.NextSecurityId = 4
         Assert.Equal(1, Access.DataAdapterUpdate(Folders))
         Using Fresh As New SyncDBAccess(New MELRADEXCommon)
-            LoadFolders(Fresh)
+            TestDatabase.Load(Fresh, Fresh.Tables.DesktopFolders)
             Assert.Equal({1, 3}, Fresh.Tables.DesktopFolders.Select(Function(f) f.DesktopFolderId).OrderBy(Function(i) i))
             Assert.Equal("uno", Fresh.Tables.DesktopFolders.FindByDesktopFolderId(1).FolderName)
             Assert.Equal(4, Fresh.Tables.DesktopFolders.FindByDesktopFolderId(3).NextSecurityId)
@@ -63,7 +58,7 @@ Public Class SyncDBAccessTests
     <Fact>
     Public Sub ARowChangedInTheDatabaseAfterTheFillRaisesDBConcurrencyException()
         TestDatabase.Execute("INSERT INTO DesktopFolders (DesktopFolderId, FolderName) VALUES (1, 'one')")
-        LoadFolders(Access)
+        TestDatabase.Load(Access, Access.Tables.DesktopFolders)
         TestDatabase.Execute("UPDATE DesktopFolders SET FolderName = 'other' WHERE DesktopFolderId = 1")
         Access.Tables.DesktopFolders.FindByDesktopFolderId(1).NextSecurityId = 5
         Assert.Throws(Of DBConcurrencyException)(Function() Access.DataAdapterUpdate(Access.Tables.DesktopFolders))

@@ -35,13 +35,6 @@ Public Class SyncObjSecurityTests
         File.Delete(LogFile)
     End Sub
 
-    Private Sub Load(ByVal ParamArray Loaded() As DataTable)
-        For Each Table As DataTable In Loaded
-            Common.cSyncDBAccess.DataAdapterInit(Table, True)
-            Common.cSyncDBAccess.DataAdapterFill(Table)
-        Next
-    End Sub
-
     ''' <summary>
     ''' The rights a new SyncObjSecurity finds for "dom/user" in a member of "dom/users" and of the
     ''' group with SID S-1-5-32-545, from the rows (folder, schedule, relation, group, SID, permissions).
@@ -73,14 +66,14 @@ Public Class SyncObjSecurityTests
     <Fact>
     Public Sub AddDefaultSecurityAddsTheOwnersRowWithTheFoldersNextSecurityId()
         TestDatabase.Execute("INSERT INTO DesktopFolders (DesktopFolderId, FolderName, NextSecurityId) VALUES (1, 'folder', 5)")
-        Load(Tables.DesktopFolders, Tables.Security)
+        TestDatabase.Load(Common.cSyncDBAccess, Tables.DesktopFolders, Tables.Security)
         Security.AddDefaultSecurity(Tables.DesktopFolders.FindByDesktopFolderId(1))
         Assert.Equal(1, TestDatabase.Count("SELECT count(*) FROM Security"))
         Assert.Equal(CInt(Permission.All), TestDatabase.Count("SELECT Permissions FROM Security WHERE DesktopFolderId = 1 AND SecurityId = 5 AND GroupName = '" & Owner & "'"))
         Assert.Equal(6, TestDatabase.Count("SELECT NextSecurityId FROM DesktopFolders WHERE DesktopFolderId = 1"))
 
         TestDatabase.Execute("UPDATE Security SET Permissions = 1")
-        Load(Tables.Security)
+        TestDatabase.Load(Common.cSyncDBAccess, Tables.Security)
         Security.BuildDefaultSecurity()
         Assert.Equal(1, TestDatabase.Count("SELECT count(*) FROM Security"))
         Assert.Equal(CInt(Permission.All), TestDatabase.Count("SELECT Permissions FROM Security"))
@@ -99,7 +92,7 @@ Public Class SyncObjSecurityTests
     <Fact>
     Public Sub VerifySecurityRecordsDeletesChangedRowsAndCompletesBareSids()
         TestDatabase.Execute("INSERT INTO DesktopFolders (DesktopFolderId, FolderName, NextSecurityId) VALUES (1, 'folder', 1)")
-        Load(Tables.DesktopFolders, Tables.Security)
+        TestDatabase.Load(Common.cSyncDBAccess, Tables.DesktopFolders, Tables.Security)
         For Each Group As String In {"dom/kept", "dom/renamed", "dom/regranted", "dom/bare"}
             Dim Row As DBTables.SecurityRow = Tables.Security.AddSecurityRow(1, 0, 0, Tables.Security.Count + 1, "", Group, Permission.Write, Date.UtcNow, "", 0)
             Row.SID = Security.EncryptSID("S-1-5-21-" & Row.SecurityId, Row)
@@ -108,7 +101,7 @@ Public Class SyncObjSecurityTests
         TestDatabase.Execute("UPDATE Security SET GroupName = 'dom/other' WHERE GroupName = 'dom/renamed'")
         TestDatabase.Execute("UPDATE Security SET Permissions = " & CInt(Permission.All) & " WHERE GroupName = 'dom/regranted'")
         TestDatabase.Execute("UPDATE Security SET SID = 'S-1-5-21-4' WHERE GroupName = 'dom/bare'")
-        Load(Tables.Security)
+        TestDatabase.Load(Common.cSyncDBAccess, Tables.Security)
 
         Security.VerifySecurityRecords()
         Assert.Equal({1, 4}, Tables.Security.Select(Function(r) r.SecurityId).OrderBy(Function(i) i))
@@ -116,7 +109,7 @@ Public Class SyncObjSecurityTests
         Assert.StartsWith("S-1-5-21-4|", TestDatabase.Scalar("SELECT SID FROM Security WHERE SecurityId = 4").ToString)
         Assert.Contains("dom/other", File.ReadAllText(LogFile))
 
-        Load(Tables.Security)
+        TestDatabase.Load(Common.cSyncDBAccess, Tables.Security)
         Security.VerifySecurityRecords()
         Assert.Equal(2, TestDatabase.Count("SELECT count(*) FROM Security"))
     End Sub

@@ -43,6 +43,16 @@ Friend Module TestDatabase
         End Using
     End Function
 
+    ''' <summary>
+    ''' Loads the tables as the callers do: DataAdapterInit with its commands built, then a fill.
+    ''' </summary>
+    Public Sub Load(ByVal Access As SyncDBLib.SyncDBAccess, ByVal ParamArray Tables() As DataTable)
+        For Each Table As DataTable In Tables
+            Access.DataAdapterInit(Table, True)
+            Access.DataAdapterFill(Table)
+        Next
+    End Sub
+
     Public Function Scalar(ByVal Sql As String) As Object
         Using Connection As New SqlConnection(ConnectionString)
             Connection.Open()

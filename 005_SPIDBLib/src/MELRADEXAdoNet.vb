@@ -80,7 +80,8 @@ Public Class MELRADEXAdoNet
                 Adapter.DeleteCommand = Builder.GetDeleteCommand(True)
             End If
             If LoadSchema Then Adapter.FillSchema(Tbl, SchemaType.Mapped)
-            If CurrentAdapter(daSQL, daOle) IsNot Nothing Then CurrentAdapter(daSQL, daOle).Dispose()
+            Dim Replaced As DbDataAdapter = CurrentAdapter(daSQL, daOle)
+            If Replaced IsNot Nothing Then Replaced.Dispose()
             If m_IsSqlServer Then daSQL = CType(Adapter, SqlDataAdapter) Else daOle = CType(Adapter, OleDbDataAdapter)
         Catch ex As Exception
             MELRADEX_AssertErrAttach(ex)

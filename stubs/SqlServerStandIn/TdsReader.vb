@@ -3,7 +3,6 @@
 Imports System.Text
 
 Friend Class TdsReader
-    Private Shared ReadOnly BaseDate As New Date(1900, 1, 1)
     Private m_Data() As Byte
     Private m_Position As Integer
 
@@ -111,10 +110,10 @@ Friend Class TdsReader
                 Dim Low As Long = BitConverter.ToUInt32(Bytes(4), 0)
                 Return ((High << 32) Or Low) / 10000D
             Case &H6F
-                If Length = 4 Then Return BaseDate.AddDays([UShort]()).AddMinutes([UShort]())
+                If Length = 4 Then Return TdsWriter.BaseDate.AddDays([UShort]()).AddMinutes([UShort]())
                 Dim Days As Integer = Int()
                 Dim Ticks As Long = BitConverter.ToUInt32(Bytes(4), 0)
-                Return BaseDate.AddDays(Days).AddTicks(CLng(Math.Round(Ticks * TimeSpan.TicksPerSecond / 300.0)))
+                Return TdsWriter.BaseDate.AddDays(Days).AddTicks(CLng(Math.Round(Ticks * TimeSpan.TicksPerSecond / 300.0)))
             Case Else
                 Select Case Length
                     Case 1 : Return [Byte]()

@@ -5,7 +5,8 @@ Imports System.Text
 Friend Class TdsWriter
     ' Latin1_General_CI_AS: LCID 1033 with case, accent and width rules, sort id 0.
     Friend Shared ReadOnly Collation() As Byte = {&H9, &H4, &HD0, &H0, &H0}
-    Private Shared ReadOnly BaseDate As New Date(1900, 1, 1)
+    ' Day 0 of TDS datetime values.
+    Friend Shared ReadOnly BaseDate As New Date(1900, 1, 1)
     Private m_Buffer As New MemoryStream
 
     Public Function ToArray() As Byte()
