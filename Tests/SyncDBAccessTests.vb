@@ -33,7 +33,7 @@ Public Class SyncDBAccessTests
 
     <Fact>
     Public Sub SavesInsertsUpdatesAndDeletes()
-        TestDatabase.Execute("INSERT INTO DesktopFolders (DesktopFolderId, FolderName, LastAlterDate) VALUES (1, 'one', '2026-01-02 03:04:05.123'), (2, 'two', NULL)")
+        TestDatabase.Execute("INSERT INTO DesktopFolders (DesktopFolderId, FolderName, LastAlterDate) VALUES (1, 'one', '2026-01-02 03:04'), (2, 'two', NULL)")
         TestDatabase.Load(Access, Access.Tables.DesktopFolders)
         Dim Folders As DBTables.DesktopFoldersDataTable = Access.Tables.DesktopFolders
         Dim Added As DBTables.DesktopFoldersRow = Folders.NewDesktopFoldersRow

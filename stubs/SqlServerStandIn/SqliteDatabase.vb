@@ -50,7 +50,30 @@ Friend Class SqliteDatabase
             Using Cmd As New SqliteCommand(Translate(IO.File.ReadAllText(SchemaFile)), m_Connection)
                 Cmd.ExecuteNonQuery()
             End Using
+            AddDateTimeTriggers()
         End If
+    End Sub
+
+    ''' <summary>
+    ''' SQL Server keeps a datetime as a datetime, whatever form its literal was written in. So that
+    ''' a row read and saved back compares equal to itself, triggers give every value written to a
+    ''' datetime column the form that parameters get (ToStorage); what is no date stays as it is.
+    ''' </summary>
+    Private Sub AddDateTimeTriggers()
+        Dim Triggers As New Text.StringBuilder
+        Using Cmd As New SqliteCommand("SELECT t.name, c.name FROM sqlite_master AS t, pragma_table_info(t.name) AS c WHERE t.type = 'table' AND lower(c.type) = 'datetime'", m_Connection)
+            Using Reader As SqliteDataReader = Cmd.ExecuteReader()
+                Do While Reader.Read()
+                    Dim Table As String = Reader.GetString(0), Column As String = Reader.GetString(1)
+                    Dim Body As String = String.Format("BEGIN UPDATE [{0}] SET [{1}] = coalesce(strftime('%Y-%m-%d %H:%M:%f', [{1}]), [{1}]) WHERE rowid = NEW.rowid; END;", Table, Column)
+                    Triggers.AppendFormat("CREATE TRIGGER [{0}_{1}_insert] AFTER INSERT ON [{0}] {2}", Table, Column, Body)
+                    Triggers.AppendFormat("CREATE TRIGGER [{0}_{1}_update] AFTER UPDATE OF [{1}] ON [{0}] {2}", Table, Column, Body)
+                Loop
+            End Using
+        End Using
+        Using Cmd As New SqliteCommand(Triggers.ToString, m_Connection)
+            Cmd.ExecuteNonQuery()
+        End Using
     End Sub
 
     ''' <summary>
