@@ -56,6 +56,22 @@ Public Class SyncDBAccessTests
     End Sub
 
     <Fact>
+    Public Sub SavesANewRowOfATableWithoutAKey()
+        Access.DataAdapterInit(Access.Tables.AgentLogons, True)
+        Dim Logon As DBTables.AgentLogonsRow = CType(Access.Tables.AgentLogons.NewRow, DBTables.AgentLogonsRow)
+        Logon.AgentPgmID = 1
+        Logon.Computer = "PC1"
+        Logon.AgentGUID = "g-1"
+        Logon.Logon = Date.Now
+        Access.Tables.AgentLogons.Rows.Add(Logon)
+        Assert.Equal(1, Access.DataAdapterUpdate(Access.Tables.AgentLogons))
+        Using Fresh As New SyncDBAccess(New MELRADEXCommon)
+            TestDatabase.Load(Fresh, Fresh.Tables.AgentLogons)
+            Assert.Equal("g-1", Fresh.Tables.AgentLogons.Single.AgentGUID)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ARowChangedInTheDatabaseAfterTheFillRaisesDBConcurrencyException()
         TestDatabase.Execute("INSERT INTO DesktopFolders (DesktopFolderId, FolderName) VALUES (1, 'one')")
         TestDatabase.Load(Access, Access.Tables.DesktopFolders)

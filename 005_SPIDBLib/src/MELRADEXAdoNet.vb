@@ -58,8 +58,10 @@ Public Class MELRADEXAdoNet
     ''' <summary>
     ''' Makes the table's adapter for the current provider. Its SELECT lists the table's columns,
     ''' or is SelectStmt when one is given; with LoadSchema, SelectStmt is added to the listed
-    ''' SELECT and the table takes the database's schema (field sizes, keys). BuildCmds builds the
-    ''' INSERT, UPDATE and DELETE commands from the SELECT. The adapter it replaces is disposed.
+    ''' SELECT and the table takes the database's schema (field sizes, keys). BuildCmds attaches a
+    ''' command builder, which makes the INSERT, UPDATE or DELETE command from the SELECT when an
+    ''' update needs it, so a table without a key still takes new rows. The adapter it replaces is
+    ''' disposed.
     ''' </summary>
     Public Sub DataAdapterInit(ByVal Tbl As DataTable, ByVal BuildCmds As Boolean, ByRef daSQL As SqlDataAdapter, ByRef daOle As OleDbDataAdapter,
                                ByVal LoadSchema As Boolean, ByVal SelectStmt As String)
@@ -75,9 +77,6 @@ Public Class MELRADEXAdoNet
             If BuildCmds Then
                 Dim Builder As DbCommandBuilder = m_Factory.CreateCommandBuilder()
                 Builder.DataAdapter = Adapter
-                Adapter.InsertCommand = Builder.GetInsertCommand(True)
-                Adapter.UpdateCommand = Builder.GetUpdateCommand(True)
-                Adapter.DeleteCommand = Builder.GetDeleteCommand(True)
             End If
             If LoadSchema Then Adapter.FillSchema(Tbl, SchemaType.Mapped)
             Dim Replaced As DbDataAdapter = CurrentAdapter(daSQL, daOle)
