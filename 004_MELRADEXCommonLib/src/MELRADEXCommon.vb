@@ -142,15 +142,32 @@ Public Class MELRADEXCommon
         If Text.Length Then cMELRADEXLog.InsertMsg(If(Style And MsgBoxStyle.Critical, "Critical: ", "") & Text, True, True)
     End Sub
 
+    ' The lock files this process has taken, by full path.
+    Private Shared m_LockFiles As New Dictionary(Of String, FileStream)
+
     ''' <summary>
-    ''' Opens the lock file for this process alone. Returns Nothing when another holder has it open.
+    ''' Opens the lock file and locks it against every other holder: FileShare.None keeps out other
+    ''' opens in this process, and a lock on its first byte other processes (under Mono a record
+    ''' lock, which goes when the stream is closed). Returns Nothing when another holder has it. A
+    ''' file this process holds is refused before it is opened again, since under Mono the close of
+    ''' a refused open would drop the record lock.
     ''' </summary>
     Public Function MELRADEX_FileLockSet(ByVal LockPath As String) As FileStream
-        Try
-            Return New FileStream(LockPath, FileMode.OpenOrCreate, FileAccess.ReadWrite, FileShare.None)
-        Catch ex As IOException
-            Return Nothing
-        End Try
+        Dim FullPath As String = Path.GetFullPath(LockPath)
+        SyncLock m_LockFiles
+            Dim Holder As FileStream = Nothing
+            If m_LockFiles.TryGetValue(FullPath, Holder) AndAlso Holder.CanRead Then Return Nothing
+            Dim Stream As FileStream = Nothing
+            Try
+                Stream = New FileStream(FullPath, FileMode.OpenOrCreate, FileAccess.ReadWrite, FileShare.None)
+                Stream.Lock(0, 1)
+                m_LockFiles(FullPath) = Stream
+                Return Stream
+            Catch ex As IOException
+                If Stream IsNot Nothing Then Stream.Dispose()
+                Return Nothing
+            End Try
+        End SyncLock
     End Function
 
     ''' <summary>
