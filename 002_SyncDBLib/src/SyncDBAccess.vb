@@ -261,13 +261,15 @@ Public Class SyncDBAccess : Implements IDisposable
    '- -------------------------------------------------------------------------------------------------------===
    Public Sub DataAdapterFree(ByVal Tbl As DataTable)
       Dim daSQL As SqlDataAdapter = Nothing, daOle As OleDbDataAdapter = Nothing
-      Dim iStackX As Integer, TableName As String = ""
+      ' -1 until the push, so a lookup that throws pops nothing.
+      Dim iStackX As Integer = -1, TableName As String = ""
       Try
-         ' The lookup runs before the routine push so the pushed name can include the table
-         ' name.
+         ' The lookup runs under the lock, so no other thread changes the adapter between it
+         ' and DataAdapterSet, and before the routine push so the pushed name can include the
+         ' table name.
+         m_LockAdapters.WaitOne()
          DataAdapterGet(Tbl, TableName, daSQL, daOle)
          iStackX = cMELRADEX.MELRADEX_RoutinePush("SyncDBAccess.DataAdapterFree " & TableName)
-         m_LockAdapters.WaitOne()
          ' Each adapter is disposed and cleared. DataAdapterSet then stores Nothing in the
          ' fields, so a later DataAdapterInit starts from no adapter.
          If daSQL IsNot Nothing Then daSQL.Dispose() : daSQL = Nothing
@@ -285,7 +287,8 @@ Public Class SyncDBAccess : Implements IDisposable
    '- -------------------------------------------------------------------------------------------------------===
    Public Sub SetSelectCommandText(ByVal Tbl As DataTable, ByVal CommandText As String)
       Dim daSQL As SqlDataAdapter = Nothing, daOle As OleDbDataAdapter = Nothing
-      Dim iStackX As Integer, TableName As String = ""
+      ' -1 until the push, so a lookup that throws pops nothing.
+      Dim iStackX As Integer = -1, TableName As String = ""
       Try
          DataAdapterGet(Tbl, TableName, daSQL, daOle)
          iStackX = cMELRADEX.MELRADEX_RoutinePush("SyncDBAccess.SetSelectCommandText " & TableName)
@@ -298,8 +301,9 @@ Public Class SyncDBAccess : Implements IDisposable
          End If
       Catch ex As Exception
          Throw
+      Finally
+         cMELRADEX.MELRADEX_RoutinePop(iStackX)
       End Try
-      cMELRADEX.MELRADEX_RoutinePop(iStackX)
    End Sub
    '== Table Methods ===============================================================================================
    Public Sub ReadOEMxml()
