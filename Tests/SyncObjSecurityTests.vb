@@ -59,8 +59,20 @@ Public Class SyncObjSecurityTests
         Assert.Equal(Granted.Execute Or Granted.PushSetupFile, Rights(1, 0, 9, True, {1, 0, 0, "dom/user", "", Permission.Execute Or Permission.DenyWrite},
                                                                    {0, 0, 9, "dom/user", "", Permission.Write Or Permission.Push_SetupFile}))
         Assert.Equal(Granted.All, Rights(1, 0, 0, False, {1, 0, 0, "dom/user", "", Permission.Read}))
-        Assert.Equal(0, CInt(Rights(1, 0, 0, False, {1, 0, 0, "other/user", "", Permission.Write}, {2, 0, 0, "dom/user", "", Permission.Write}, {1, 7, 0, "dom/user", "", Permission.Write})))
+        Assert.Equal(0, CInt(Rights(1, 0, 0, False, {1, 0, 0, "other/user", "", Permission.Write}, {2, 0, 0, "dom/user", "", Permission.Write}, {1, 7, 0, "dom/user", "", Permission.Write},
+                                    {1, 0, 0, "om/user", "", Permission.Write}, {1, 0, 0, "om/x", "S-1-5-32-545", Permission.Write})))
         Assert.Equal(Granted.Execute, Rights(1, 0, 0, False, {1, 0, 0, "dom/Administrators", "S-1-5-32-545|check", Permission.Execute}))
+    End Sub
+
+    <Fact>
+    Public Sub EffectiveRightsAreComputedAgainForAnotherInheritOrChangedRows()
+        Dim Table As New DBTables.SecurityDataTable
+        Dim FolderRow As DBTables.SecurityRow = Table.AddSecurityRow(1, 0, 0, 1, "", "dom/user", Permission.Read, Date.UtcNow, "", 0)
+        Table.AddSecurityRow(0, 0, 9, 2, "", "dom/user", Permission.Write, Date.UtcNow, "", 0)
+        Assert.Equal(Granted.Write, Security.EffectiveRights(1, 0, 9, Table, False, "dom/user"))
+        Assert.Equal(Granted.All, Security.EffectiveRights(1, 0, 9, Table, True, "dom/user"))
+        FolderRow.Permissions = Permission.Execute
+        Assert.Equal(Granted.Write Or Granted.Execute, Security.EffectiveRights(1, 0, 9, Table, True, "dom/user"))
     End Sub
 
     <Fact>
@@ -76,6 +88,14 @@ Public Class SyncObjSecurityTests
         TestDatabase.Load(Common.cSyncDBAccess, Tables.Security)
         Security.BuildDefaultSecurity()
         Assert.Equal(1, TestDatabase.Count("SELECT count(*) FROM Security"))
+        Assert.Equal(CInt(Permission.All), TestDatabase.Count("SELECT Permissions FROM Security"))
+
+        Dim Row As DBTables.SecurityRow = Tables.Security.Single
+        Row.Permissions = Permission.Write
+        Row.SID = Security.EncryptSID(Row.SID, Row)
+        Common.cSyncDBAccess.DataAdapterUpdate(Tables.Security)
+        Security.BuildDefaultSecurity()
+        Security.VerifySecurityRecords()
         Assert.Equal(CInt(Permission.All), TestDatabase.Count("SELECT Permissions FROM Security"))
     End Sub
 

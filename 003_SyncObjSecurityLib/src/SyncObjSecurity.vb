@@ -133,12 +133,12 @@ Public Class SyncObjSecurity
             ' A GroupString passed in must use the same comma-separated, "/"-separated form that
             ' GetUserGroups builds.
             If GroupString Is Nothing Then
-                GroupName = GetUserGroups() & ","
+                GroupName = "," & GetUserGroups() & ","
             Else
 
-                ' The trailing comma lets every entry, the last one included, be matched as
-                ' "name,".
-                GroupName = GroupString & ","
+                ' The leading and trailing commas let every entry, the first and the last
+                ' included, be matched whole as ",name,".
+                GroupName = "," & GroupString & ","
             End If
             LineLen = Len(GroupName)
             If LineLen = 0 Then
@@ -152,8 +152,9 @@ Public Class SyncObjSecurity
             ' together.
             m_LockShared.WaitOne()
             ' A cached result of 0 is never reused, so a caller with no rights always recomputes.
-            ' The key does not include Inherit or the contents of SecurityTbl.
-            If GroupName = UserGroups And _
+            ' The key includes Inherit and the table itself, and a change to the table's rows
+            ' clears the cached result (SecurityTblChanged).
+            If GroupName = UserGroups And Inherit = m_Inherit And SecurityTbl Is m_SecurityTbl And _
             RelationId = m_RelId And ScheduleId = m_ScheduleId And FolderId = m_DeskTopFolderID And d_EffectiveRights <> 0 Then
                 EffectiveRights = d_EffectiveRights
                 ' Leaving the Try with GoTo still runs Finally, which releases the mutex and
@@ -165,6 +166,8 @@ Public Class SyncObjSecurity
             m_DeskTopFolderID = FolderId
             m_ScheduleId = ScheduleId
             m_RelId = RelationId
+            m_Inherit = Inherit
+            m_SecurityTbl = SecurityTbl
             SecurityView = New DataView(SecurityTbl)
             If Inherit = True Then
                 If ScheduleId <> 0 Or RelationId <> 0 Then
@@ -186,11 +189,11 @@ Public Class SyncObjSecurity
                         ' The SID column holds "sid|check", and only the plain SID is compared.
                         GroupSid = SecurityRow.SID.Split("|".ToCharArray)(0)
 
-                        Dim GroupNameCompare As String = String.Format("{0},", SecurityRow.GroupName.ToLower)
+                        Dim GroupNameCompare As String = String.Format(",{0},", SecurityRow.GroupName.ToLower)
                         ' Matches the "{sid}" entries that GetUserGroups writes for non-account
                         ' groups. For example, a row "dom/x" with SID s matches the entry
-                        ' "dom/{s},".
-                        Dim GroupSidCompare As String = String.Format("{0}/{{{1}}},", DomainName.ToLower, GroupSid.ToLower)
+                        ' ",dom/{s},".
+                        Dim GroupSidCompare As String = String.Format(",{0}/{{{1}}},", DomainName.ToLower, GroupSid.ToLower)
                         If GroupName.Contains(GroupNameCompare) = False And GroupName.Contains(GroupSidCompare) = False Then
                             Continue For
                         End If
@@ -268,8 +271,8 @@ Public Class SyncObjSecurity
                 End If
                 GroupSid = SecurityRow.SID.Split("|".ToCharArray)(0)
 
-                Dim GroupNameCompare As String = String.Format("{0},", SecurityRow.GroupName.ToLower)
-                Dim GroupSidCompare As String = String.Format("{0}/{{{1}}},", DomainName.ToLower, GroupSid.ToLower)
+                Dim GroupNameCompare As String = String.Format(",{0},", SecurityRow.GroupName.ToLower)
+                Dim GroupSidCompare As String = String.Format(",{0}/{{{1}}},", DomainName.ToLower, GroupSid.ToLower)
                 If GroupName.Contains(GroupNameCompare) = False And GroupName.Contains(GroupSidCompare) = False Then
                     Continue For
                 End If
@@ -472,7 +475,7 @@ RoutineExit:
     ''' <summary>
     ''' Looks only at rows for exactly this folder, schedule and relation. Quotes in GroupName are
     ''' doubled so the filter expression parses. When a row exists with different permissions, the
-    ''' first match is given NewPermissions.
+    ''' first match is given NewPermissions and its SID check is built again to match them.
     ''' </summary>
     Private Function SecurityRecordExists(ByVal GroupName As String, ByVal NewPermissions As Integer, ByVal FolderId As Integer, Optional ByVal ScheduleId As Integer = 0, Optional ByVal RelationId As Integer = 0) As Boolean
         Dim SecurityRows As SyncDBLib.DBTables.SecurityRow()
@@ -484,6 +487,7 @@ RoutineExit:
         If rows AndAlso SecurityRows(0).Permissions <> NewPermissions Then
             'If this is an update of the permissions
             SecurityRows(0).Permissions = NewPermissions
+            SecurityRows(0).SID = EncryptSID(SecurityRows(0).SID, SecurityRows(0))
         End If
         Return rows
     End Function
@@ -654,7 +658,7 @@ RoutineExit:
 
             OldEnforceConstraints = cSyncDBAccess.Tables.EnforceConstraints
             ' Kept off while the folder, schedule and relation root tables are filled. The old
-            ' setting is restored before the relation loop.
+            ' setting is restored before the relation loop, or in Catch when an error comes first.
             cSyncDBAccess.Tables.EnforceConstraints = False
             cSyncDBAccess.DataAdapterInit(cSyncDBAccess.Tables.DesktopFolders, True)
             cSyncDBAccess.DataAdapterFill(cSyncDBAccess.Tables.DesktopFolders, False, NullInt)
@@ -748,6 +752,8 @@ RoutineExit:
 
         Catch Ex As Exception
             cSyncCommon.DebugNotify(Ex, , MsgBoxStyle.Critical)
+            ' Constraints switched off above go on again, unless turning them on is what failed.
+            If OldEnforceConstraints AndAlso Not TypeOf Ex Is ConstraintException Then cSyncDBAccess.Tables.EnforceConstraints = True
         Finally
             MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePop(ErrNbr)
         End Try
@@ -998,12 +1004,21 @@ RoutineExit:
 #Region "Domains, Groups, accounts that current user is member of"
     ''' <summary>
     ''' The one-entry cache key and value for EffectiveRights, read and written only while
-    ''' m_LockShared is held.
+    ''' m_LockShared is held, but for SecurityTblChanged clearing the value.
     ''' </summary>
     Private m_DeskTopFolderID As Integer
     Private m_ScheduleId As Integer
     Private m_RelId As Integer
+    Private m_Inherit As Boolean
+    Private WithEvents m_SecurityTbl As SyncDBLib.DBTables.SecurityDataTable
     Private d_EffectiveRights As SyncAsyncMsgsLib.SyncAsyncMsgs.AgentMsg_SecurityGrantedFlags
+    ''' <summary>
+    ''' A row of the cached table was added, changed or deleted, or the table was cleared: the
+    ''' cached result no longer holds, and 0 is never reused.
+    ''' </summary>
+    Private Sub SecurityTblChanged(ByVal sender As Object, ByVal e As EventArgs) Handles m_SecurityTbl.RowChanged, m_SecurityTbl.RowDeleted, m_SecurityTbl.TableCleared
+        d_EffectiveRights = 0
+    End Sub
 #End Region
     ''' <summary>
     ''' Builds a comma-separated list with no trailing comma. The first entry is "domain/logon",
