@@ -120,16 +120,16 @@ Public Class SyncObjSecurity
         Static UserGroups As String = ""
         Dim DomainName As String = ""
         Dim GroupName As String
-        Dim GroupName1 As String = ""
+        Dim AccountName As String = ""
         Dim GroupSid As String = ""
         Dim LineLen As Integer
         Dim Line As New Text.StringBuilder(512)
-        Dim ErrNbr As Integer
+        Dim ThisRoutineInstance As Integer
         Dim Index As Integer
-        Const ModuleName As String = "SyncObjSecurity.EffectiveRights"
+        Const ThisRoutineName As String = "SyncObjSecurity.EffectiveRights"
 
         Try
-            ErrNbr = MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePush(ModuleName, MELRADEXCommonLib.MELRADEXCommon.TraceEngine.TraceSync)
+            ThisRoutineInstance = MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePush(ThisRoutineName, MELRADEXCommonLib.MELRADEXCommon.TraceEngine.TraceSync)
             ' A GroupString passed in must use the same comma-separated, "/"-separated form that
             ' GetUserGroups builds.
             If GroupString Is Nothing Then
@@ -181,10 +181,10 @@ Public Class SyncObjSecurity
                         Index = SecurityRow.GroupName.IndexOf("/")
                         If Index <> -1 Then
                             DomainName = SecurityRow.GroupName.Substring(0, Index)
-                            GroupName1 = SecurityRow.GroupName.Substring(Index + 1)
+                            AccountName = SecurityRow.GroupName.Substring(Index + 1)
 
                         Else
-                            GroupName1 = SecurityRow.GroupName
+                            AccountName = SecurityRow.GroupName
                         End If
                         ' The SID column holds "sid|check", and only the plain SID is compared.
                         GroupSid = SecurityRow.SID.Split("|".ToCharArray)(0)
@@ -264,10 +264,10 @@ Public Class SyncObjSecurity
                 Index = SecurityRow.GroupName.IndexOf("/")
                 If Index <> -1 Then
                     DomainName = SecurityRow.GroupName.Substring(0, Index)
-                    GroupName1 = SecurityRow.GroupName.Substring(Index + 1)
+                    AccountName = SecurityRow.GroupName.Substring(Index + 1)
 
                 Else
-                    GroupName1 = SecurityRow.GroupName
+                    AccountName = SecurityRow.GroupName
                 End If
                 GroupSid = SecurityRow.SID.Split("|".ToCharArray)(0)
 
@@ -342,7 +342,7 @@ Public Class SyncObjSecurity
             End If
             m_LockShared.ReleaseMutex()
 
-            MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePop(ErrNbr)
+            MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePop(ThisRoutineInstance)
         End Try
 RoutineExit:
 
@@ -356,8 +356,8 @@ RoutineExit:
     ''' rethrown.
     ''' </summary>
     Public Sub BuildDefaultSecurity()
-        Const ModuleName As String = "SyncObjSecurity.BuildDefaultSecurity"
-        Dim ErrNbr As Integer = MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePush(ModuleName, MELRADEXCommonLib.MELRADEXCommon.TraceEngine.TraceLogic)
+        Const ThisRoutineName As String = "SyncObjSecurity.BuildDefaultSecurity"
+        Dim ThisRoutineInstance As Integer = MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePush(ThisRoutineName, MELRADEXCommonLib.MELRADEXCommon.TraceEngine.TraceLogic)
         Dim DeskFolderRow As SyncDBLib.DBTables.DesktopFoldersRow
 
         Try
@@ -371,7 +371,7 @@ RoutineExit:
         Catch Ex As Exception
             cSyncCommon.DebugNotify(Ex, , MsgBoxStyle.Critical)
         Finally
-            MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePop(ErrNbr)
+            MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePop(ThisRoutineInstance)
         End Try
     End Sub
 
@@ -386,16 +386,16 @@ RoutineExit:
         Dim TargetDomainName As String
         Dim OwnerName As String
         Dim IsOnDomain As Boolean
-        Dim ErrNbr As Integer
+        Dim ThisRoutineInstance As Integer
         Dim AdminAccount As WellKnownSidInfo
         Dim AdminGroupName As String
         Dim OwnerRow As SyncDBLib.DBTables.SecurityRow
         Dim AdminRow As SyncDBLib.DBTables.SecurityRow
         Dim DomainAdminRow As SyncDBLib.DBTables.SecurityRow
 
-        Const ModuleName As String = "SyncObjSecurity.AddDefaultSecurity"
+        Const ThisRoutineName As String = "SyncObjSecurity.AddDefaultSecurity"
         Try
-            ErrNbr = MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePush(ModuleName, MELRADEXCommonLib.MELRADEXCommon.TraceEngine.TraceLogic)
+            ThisRoutineInstance = MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePush(ThisRoutineName, MELRADEXCommonLib.MELRADEXCommon.TraceEngine.TraceLogic)
             cSyncDBAccess.DataAdapterInit(cSyncDBAccess.Tables.Security, True)
 
             TargetDomainName = System.Environment.UserDomainName
@@ -469,7 +469,7 @@ RoutineExit:
         Catch Ex As Exception
             cSyncCommon.DebugNotify(Ex, , MsgBoxStyle.Critical)
         Finally
-            MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePop(ErrNbr)
+            MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePop(ThisRoutineInstance)
         End Try
     End Sub
     ''' <summary>
@@ -479,17 +479,17 @@ RoutineExit:
     ''' </summary>
     Private Function SecurityRecordExists(ByVal GroupName As String, ByVal NewPermissions As Integer, ByVal FolderId As Integer, Optional ByVal ScheduleId As Integer = 0, Optional ByVal RelationId As Integer = 0) As Boolean
         Dim SecurityRows As SyncDBLib.DBTables.SecurityRow()
-        Dim rows As Boolean
+        Dim Exists As Boolean
 
         SecurityRows = cSyncDBAccess.Tables.Security.Select(String.Format("DesktopFolderId={0} and ScheduleId={1} and RelationId={2} and GroupName='{3}'", _
                                                             FolderId, ScheduleId, RelationId, Replace(GroupName, "'", "''")))
-        rows = (SecurityRows.Length > 0)
-        If rows AndAlso SecurityRows(0).Permissions <> NewPermissions Then
+        Exists = (SecurityRows.Length > 0)
+        If Exists AndAlso SecurityRows(0).Permissions <> NewPermissions Then
             'If this is an update of the permissions
             SecurityRows(0).Permissions = NewPermissions
             SecurityRows(0).SID = EncryptSID(SecurityRows(0).SID, SecurityRows(0))
         End If
-        Return rows
+        Return Exists
     End Function
     ''' <summary>
     ''' Every field that feeds the check must already hold its final value when this is called: the
@@ -546,7 +546,7 @@ RoutineExit:
     ''' exactly three parts and each part matches the row.
     ''' </summary>
     Private Function DecryptSID(ByRef SID As String, ByVal SecurityRow As SyncDBLib.DBTables.SecurityRow) As Boolean
-        Dim rows As Boolean = False
+        Dim Valid As Boolean = False
         Dim Check As Integer
         Dim Values() As String
         Dim CheckValues() As String
@@ -554,8 +554,8 @@ RoutineExit:
         Try
             If Len(SecurityRow.SID) = 0 OrElse SecurityRow.SID.IndexOf("|") < 0 Then
                 SID = SecurityRow.SID
-                rows = True
-                Return rows
+                Valid = True
+                Return Valid
             End If
             Values = Split(SecurityRow.SID, "|")
             SID = Values(0)
@@ -571,23 +571,23 @@ RoutineExit:
                      SecurityRow.LastAlterDate.Day * SecurityRow.LastAlterDate.Month * SecurityRow.LastAlterDate.Year Mod 13 + _
                      SecurityRow.LastAlterDate.Day * _
                      SecurityRow.LastAlterDate.Year \ 57
-            ' The empty branches leave rows False at the first mismatch. A GroupName that contains
+            ' The empty branches leave Valid False at the first mismatch. A GroupName that contains
             ' a pipe splits into more than three parts, so its row never passes.
             If CheckValues.Length <> 3 Then
             ElseIf Not IsNumeric(CheckValues(0)) OrElse CInt(CheckValues(0)) <> Check Then
             ElseIf CheckValues(1) <> SecurityRow.GroupName Then
             ElseIf Not IsNumeric(CheckValues(2)) OrElse CInt(CheckValues(2)) <> SecurityRow.Permissions Then
             ElseIf True Then
-                rows = True
+                Valid = True
             End If
         Catch Ex As Exception
             ' Any exception, including a failed TranslateFrom, counts as a failed check and sets
             ' SyncStatus to ReselectAccount.
             cSyncCommon.DebugNotify(Ex, , MsgBoxStyle.Critical)
-            rows = False
+            Valid = False
             cSyncCommon.SyncStatus = SyncCommonLib.SyncCommon.SyncStsTypes.ReselectAccount
         End Try
-        Return rows
+        Return Valid
     End Function
     ''' <summary>
     ''' Adds the same default rows as the folder overload for every folder, through
@@ -602,14 +602,14 @@ RoutineExit:
         Dim OwnerName As String
         Dim IsOnDomain As Boolean
         Dim DeskTopFolderRow As SyncDBLib.DBTables.DesktopFoldersRow
-        Dim ErrNbr As Integer
+        Dim ThisRoutineInstance As Integer
         Dim AdminAccount As WellKnownSidInfo
         Dim AdminGroupName As String
         Dim OldEnforceConstraints As Boolean
         Const NullInt As Integer = 0
         Dim ScheduleRow As SyncDBLib.DBTables.SchedulesRow
         Dim RelationRootsRow As SyncDBLib.DBTables.RelationRootsRow
-        Dim DeskTopFolderRow1 As SyncDBLib.DBTables.DesktopFoldersRow
+        Dim RelationFolderRow As SyncDBLib.DBTables.DesktopFoldersRow
         Dim ScheduleOwnerRow As SyncDBLib.DBTables.SecurityRow
         Dim ScheduleAdminRow As SyncDBLib.DBTables.SecurityRow
         Dim ScheduleDomainAdminRow As SyncDBLib.DBTables.SecurityRow
@@ -617,9 +617,9 @@ RoutineExit:
         Dim RelationAdminRow As SyncDBLib.DBTables.SecurityRow
         Dim RelationDomainAdminRow As SyncDBLib.DBTables.SecurityRow
 
-        Const ModuleName As String = "SyncObjSecurity.AddDefaultSecurity"
+        Const ThisRoutineName As String = "SyncObjSecurity.AddDefaultSecurity"
         Try
-            ErrNbr = MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePush(ModuleName, MELRADEXCommonLib.MELRADEXCommon.TraceEngine.TraceLogic)
+            ThisRoutineInstance = MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePush(ThisRoutineName, MELRADEXCommonLib.MELRADEXCommon.TraceEngine.TraceLogic)
 
             cSyncDBAccess.DataAdapterInit(cSyncDBAccess.Tables.Security, True)
             TargetDomainName = System.Environment.UserDomainName
@@ -715,10 +715,10 @@ RoutineExit:
                 ' Relation roots that still need their initial sync get no default rows on this
                 ' pass.
                 If (RelationRootsRow.Flags And SyncDBLib.DBTables.RelationRootsRow.Flag.RelationInitSyncRequired) = 0 Then
-                    DeskTopFolderRow1 = cSyncDBAccess.Tables.DesktopFolders.FindByDesktopFolderId(RelationRootsRow.DesktopFolderId)
+                    RelationFolderRow = cSyncDBAccess.Tables.DesktopFolders.FindByDesktopFolderId(RelationRootsRow.DesktopFolderId)
                     If SecurityRecordExists(OwnerName, SecurityPermissions.All, RelationRootsRow.DesktopFolderId, 0, RelationRootsRow.RelationId) = False Then
                         RelationOwnerRow = cSyncDBAccess.Tables.Security.NewSecurityRow
-                        InitNewSecurityRow(DeskTopFolderRow1, RelationOwnerRow)
+                        InitNewSecurityRow(RelationFolderRow, RelationOwnerRow)
                         ' Set after InitNewSecurityRow, which resets RelationId to 0, and before
                         ' EncryptSID, which includes it in the check.
                         RelationOwnerRow.RelationId = RelationRootsRow.RelationId
@@ -729,7 +729,7 @@ RoutineExit:
                     If AdminGroupName.Length Then
                         If SecurityRecordExists(AdminGroupName, SecurityPermissions.All, RelationRootsRow.DesktopFolderId, 0, RelationRootsRow.RelationId) = False Then
                             RelationAdminRow = cSyncDBAccess.Tables.Security.NewSecurityRow
-                            InitNewSecurityRow(DeskTopFolderRow1, RelationAdminRow)
+                            InitNewSecurityRow(RelationFolderRow, RelationAdminRow)
                             RelationAdminRow.RelationId = RelationRootsRow.RelationId
                             RelationAdminRow.GroupName = AdminGroupName
                             RelationAdminRow.SID = EncryptSID(GetAccountSIDFromDE(RelationAdminRow.GroupName), RelationAdminRow)
@@ -739,7 +739,7 @@ RoutineExit:
                     If OwnerDomainName.Length Then
                         If SecurityRecordExists(OwnerDomainName, SecurityPermissions.All, RelationRootsRow.DesktopFolderId, 0, RelationRootsRow.RelationId) = False Then
                             RelationDomainAdminRow = cSyncDBAccess.Tables.Security.NewSecurityRow
-                            InitNewSecurityRow(DeskTopFolderRow1, RelationDomainAdminRow)
+                            InitNewSecurityRow(RelationFolderRow, RelationDomainAdminRow)
                             RelationDomainAdminRow.RelationId = RelationRootsRow.RelationId
                             RelationDomainAdminRow.GroupName = OwnerDomainName
                             RelationDomainAdminRow.SID = EncryptSID(GetAccountSIDFromDE(RelationDomainAdminRow.GroupName), RelationDomainAdminRow)
@@ -755,7 +755,7 @@ RoutineExit:
             ' Constraints switched off above go on again, unless turning them on is what failed.
             If OldEnforceConstraints AndAlso Not TypeOf Ex Is ConstraintException Then cSyncDBAccess.Tables.EnforceConstraints = True
         Finally
-            MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePop(ErrNbr)
+            MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePop(ThisRoutineInstance)
         End Try
     End Sub
     ''' <summary>
@@ -764,8 +764,8 @@ RoutineExit:
     ''' RelationId, GroupName and SID afterwards.
     ''' </summary>
     Private Sub InitNewSecurityRow(ByVal DeskFolderRow As SyncDBLib.DBTables.DesktopFoldersRow, ByVal rowSecurity As SyncDBLib.DBTables.SecurityRow)
-        Const ModuleName As String = "SyncObjSecurity.InitNewSecurityRow"
-        Dim ErrNbr As Integer = MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePush(ModuleName, MELRADEXCommonLib.MELRADEXCommon.TraceEngine.TraceLogic)
+        Const ThisRoutineName As String = "SyncObjSecurity.InitNewSecurityRow"
+        Dim ThisRoutineInstance As Integer = MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePush(ThisRoutineName, MELRADEXCommonLib.MELRADEXCommon.TraceEngine.TraceLogic)
         Try
             With rowSecurity
                 .DesktopFolderId = DeskFolderRow.DesktopFolderId
@@ -783,7 +783,7 @@ RoutineExit:
             MELRADEXMsgManager.MELRADEX_AssertErrAttach(Ex)
             Throw
         Finally
-            MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePop(ErrNbr)
+            MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePop(ThisRoutineInstance)
         End Try
     End Sub
     ''' <summary>
@@ -794,13 +794,13 @@ RoutineExit:
     ''' </summary>
     Private Function NextSecurityId(ByVal DeskFolderRow As SyncDBLib.DBTables.DesktopFoldersRow) As Integer
         Dim NewSecurityId As Integer
-        Dim ErrNbr As Integer
+        Dim ThisRoutineInstance As Integer
         Dim SaveRow As SyncDBLib.DBTables.DesktopFoldersRow = DeskFolderRow
         Dim CommitDone As Boolean
-        Const ModuleName As String = "SyncObjSecurity.NextSecurityId"
+        Const ThisRoutineName As String = "SyncObjSecurity.NextSecurityId"
 
         Try
-            ErrNbr = MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePush(ModuleName, MELRADEXCommonLib.MELRADEXCommon.TraceEngine.TraceLogic)
+            ThisRoutineInstance = MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePush(ThisRoutineName, MELRADEXCommonLib.MELRADEXCommon.TraceEngine.TraceLogic)
             cSyncDBAccess.DataAdapterInit(cSyncDBAccess.Tables.Security, True)
             While CommitDone = False
                 NewSecurityId = SaveRow.NextSecurityId
@@ -834,7 +834,7 @@ RoutineExit:
             MELRADEXMsgManager.MELRADEX_AssertErrAttach(Ex)
             Throw
         Finally
-            MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePop(ErrNbr)
+            MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePop(ThisRoutineInstance)
         End Try
     End Function
 #End Region
@@ -845,8 +845,8 @@ RoutineExit:
     ''' </summary>
     Public Function GetAccountSIDFromDE(ByRef AccountName As String) As String
         Dim domainUser As DirectoryServices.DirectoryEntry = Nothing
-        Const ModuleName As String = "SyncObjSecurity.GetAccountSIDFromDE"
-        Dim ErrNbr As Integer = MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePush(ModuleName)
+        Const ThisRoutineName As String = "SyncObjSecurity.GetAccountSIDFromDE"
+        Dim ThisRoutineInstance As Integer = MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePush(ThisRoutineName)
 
         Try
             domainUser = New DirectoryServices.DirectoryEntry("WinNT://" + AccountName)
@@ -859,7 +859,7 @@ RoutineExit:
             If domainUser IsNot Nothing Then
                 domainUser.Dispose()
             End If
-            MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePop(ErrNbr)
+            MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePop(ThisRoutineInstance)
         End Try
     End Function
 #Region "Server Account Info Via PInvokes"
@@ -875,8 +875,8 @@ RoutineExit:
         '1) Get DCName of the given domain
         '2) Get domainSid from NetUserModalsGet()
         '3) Get WellKnownSidInfo. and return values to caller
-        Const ModuleName As String = "SyncObjSecurity.GetAccountBySIDType"
-        Dim ErrNbr As Integer
+        Const ThisRoutineName As String = "SyncObjSecurity.GetAccountBySIDType"
+        Dim ThisRoutineInstance As Integer
         Dim ReturnedStructure As WellKnownSidInfo
         Dim Status As Integer
         Dim ptrDomainSID As IntPtr
@@ -893,7 +893,7 @@ RoutineExit:
         Dim DCName As String
 
         Try
-            ErrNbr = MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePush(ModuleName)
+            ThisRoutineInstance = MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePush(ThisRoutineName)
             ReturnedStructure = New WellKnownSidInfo
             'If DomainName is passed, it means we are looking for domain user
             If DomainName.Length Then
@@ -979,7 +979,7 @@ RoutineExit:
                 Sid = IntPtr.Zero
             End If
 
-            MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePop(ErrNbr)
+            MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePop(ThisRoutineInstance)
         End Try
     End Function
     <DllImportAttribute("netapi32.dll", EntryPoint:="NetGetDCName", CharSet:=CharSet.Ansi, SetLastError:=True, ExactSpelling:=True)> _
@@ -1031,8 +1031,8 @@ RoutineExit:
         Dim Groups As Text.StringBuilder
         Dim TargetDomainName As String
         Dim ComputerName As String
-        Dim ErrNbr As Integer
-        Const ModuleName As String = "SyncObjSecurity.GetUserGroups"
+        Dim ThisRoutineInstance As Integer
+        Const ThisRoutineName As String = "SyncObjSecurity.GetUserGroups"
 
         Dim GroupName As String
         Dim Index As Integer
@@ -1041,7 +1041,7 @@ RoutineExit:
         Groups = New Text.StringBuilder(512)
         Save_GetUserGroups = ""
         Try
-            ErrNbr = MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePush(ModuleName)
+            ThisRoutineInstance = MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePush(ThisRoutineName)
 
             TargetDomainName = System.Environment.UserDomainName
             ComputerName = System.Environment.MachineName
@@ -1110,7 +1110,7 @@ RoutineExit:
         Finally
             Save_GetUserGroups = Groups.ToString
             MELRADEXMsgManager.cMELRADEX.cMELRADEXLog.InsertMsg("UserId and Groups=" & Groups.ToString, True)
-            MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePop(ErrNbr)
+            MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePop(ThisRoutineInstance)
         End Try
 
         Return Save_GetUserGroups
@@ -1120,12 +1120,12 @@ RoutineExit:
     ''' part added. All changes are saved together by the single update at the end.
     ''' </summary>
     Public Sub VerifySecurityRecords()
-        Dim ErrNbr As Integer
-        Const ModuleName As String = "SyncObjSecurity.VerifySecurityRecords"
+        Dim ThisRoutineInstance As Integer
+        Const ThisRoutineName As String = "SyncObjSecurity.VerifySecurityRecords"
         Dim Security As SyncDBLib.DBTables.SecurityRow
         Dim SID As String
         Try
-            ErrNbr = MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePush(ModuleName)
+            ThisRoutineInstance = MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePush(ThisRoutineName)
             SID = ""
             For Each Security In cSyncDBAccess.Tables.Security.Rows
                 If DecryptSID(SID, Security) = False Then
@@ -1145,7 +1145,7 @@ RoutineExit:
         Catch Ex As Exception
             cSyncCommon.DebugNotify(Ex, , MsgBoxStyle.Critical)
         Finally
-            MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePop(ErrNbr)
+            MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePop(ThisRoutineInstance)
         End Try
     End Sub
 
@@ -1216,13 +1216,13 @@ RoutineExit:
     End Function
 #End Region
     Public Sub New(ByVal clsMELRADEX As MELRADEXCommonLib.MELRADEXCommon, ByVal clsSyncCommon As SyncCommonLib.SyncCommon)
-        Dim ErrNbr As Integer
-        Const ModuleName = "SyncObjSecurity.New"
+        Dim ThisRoutineInstance As Integer
+        Const ThisRoutineName = "SyncObjSecurity.New"
 
         Try
             ' Must be assigned before RoutinePush, which is called through it.
             MELRADEXMsgManager.cMELRADEX = clsMELRADEX
-            ErrNbr = MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePush(ModuleName)
+            ThisRoutineInstance = MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePush(ThisRoutineName)
 
             Me.cSyncCommon = clsSyncCommon
             Me.cSyncDBAccess = Me.cSyncCommon.cSyncDBAccess
@@ -1230,7 +1230,7 @@ RoutineExit:
             MELRADEXMsgManager.MELRADEX_AssertErrAttach(Ex)
             Throw
         Finally
-            MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePop(ErrNbr)
+            MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePop(ThisRoutineInstance)
         End Try
 
     End Sub
