@@ -192,7 +192,7 @@ Public Class SyncDBAccess : Implements IDisposable
       Try
          iStackX = cMELRADEX.MELRADEX_RoutinePush("SyncDBAccess.DataAdapterInit")
          m_LockAdapters.WaitOne()
-         Dim TableName As String = Left(Tbl.GetType.Name, Len(Tbl.GetType.Name) - 9)
+         Dim TableName As String = ""
          DataAdapterGet(Tbl, TableName, daSQL, daOle)
          cADONet.DataAdapterInit(Tbl, BuildCmds, daSQL, daOle, LoadSchema, SelectStmt)
          ' Writes the locals back into the table's fields, so the fields hold whatever daSQL

@@ -122,7 +122,6 @@ Public Class SyncObjSecurity
         Dim GroupName As String
         Dim AccountName As String = ""
         Dim GroupSid As String = ""
-        Dim LineLen As Integer
         Dim Line As New Text.StringBuilder(512)
         Dim ThisRoutineInstance As Integer
         Dim Index As Integer
@@ -140,8 +139,7 @@ Public Class SyncObjSecurity
                 ' included, be matched whole as ",name,".
                 GroupName = "," & GroupString & ","
             End If
-            LineLen = Len(GroupName)
-            If LineLen = 0 Then
+            If Len(GroupName) = 0 Then
                 GroupName = "'" & "<NoGroup>'"
             End If
             ' Matching ignores case only because both this list and the row values are lowered
@@ -498,7 +496,6 @@ RoutineExit:
     ''' deletes it.
     ''' </summary>
     Public Function EncryptSID(ByVal SID As String, ByVal SecurityRow As SyncDBLib.DBTables.SecurityRow) As String
-        Dim EncryptedString As String = ""
         Dim Values() As String
         Try
 
@@ -538,7 +535,7 @@ RoutineExit:
 
 
         ' Reached only when building the value throws, so the caller then stores an empty string.
-        Return EncryptedString
+        Return ""
     End Function
     ''' <summary>
     ''' Returns True with the bare SID for rows that have no check part yet, meaning an empty SID or
@@ -1036,10 +1033,8 @@ RoutineExit:
 
         Dim GroupName As String
         Dim Index As Integer
-        Dim Save_GetUserGroups As String
         GetUserGroups = ""
         Groups = New Text.StringBuilder(512)
-        Save_GetUserGroups = ""
         Try
             ThisRoutineInstance = MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePush(ThisRoutineName)
 
@@ -1108,12 +1103,11 @@ RoutineExit:
         Catch Ex As Exception
             MELRADEXMsgManager.MELRADEX_AssertErrAttach(Ex)
         Finally
-            Save_GetUserGroups = Groups.ToString
             MELRADEXMsgManager.cMELRADEX.cMELRADEXLog.InsertMsg("UserId and Groups=" & Groups.ToString, True)
             MELRADEXMsgManager.cMELRADEX.MELRADEX_RoutinePop(ThisRoutineInstance)
         End Try
 
-        Return Save_GetUserGroups
+        Return Groups.ToString
     End Function
     ''' <summary>
     ''' Rows that fail the check are logged and deleted. Rows that still hold a bare SID get a check
