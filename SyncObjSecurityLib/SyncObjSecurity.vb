@@ -120,7 +120,6 @@ Public Class SyncObjSecurity
         Static UserGroups As String = ""
         Dim DomainName As String = ""
         Dim GroupName As String
-        Dim AccountName As String = ""
         Dim GroupSid As String = ""
         Dim Line As New Text.StringBuilder(512)
         Dim ThisRoutineInstance As Integer
@@ -179,10 +178,6 @@ Public Class SyncObjSecurity
                         Index = SecurityRow.GroupName.IndexOf("/")
                         If Index <> -1 Then
                             DomainName = SecurityRow.GroupName.Substring(0, Index)
-                            AccountName = SecurityRow.GroupName.Substring(Index + 1)
-
-                        Else
-                            AccountName = SecurityRow.GroupName
                         End If
                         ' The SID column holds "sid|check", and only the plain SID is compared.
                         GroupSid = SecurityRow.SID.Split("|".ToCharArray)(0)
@@ -262,10 +257,6 @@ Public Class SyncObjSecurity
                 Index = SecurityRow.GroupName.IndexOf("/")
                 If Index <> -1 Then
                     DomainName = SecurityRow.GroupName.Substring(0, Index)
-                    AccountName = SecurityRow.GroupName.Substring(Index + 1)
-
-                Else
-                    AccountName = SecurityRow.GroupName
                 End If
                 GroupSid = SecurityRow.SID.Split("|".ToCharArray)(0)
 
